@@ -1,0 +1,2 @@
+Partial Class dsArtikelImport
+End Class
