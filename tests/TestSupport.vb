@@ -1,0 +1,121 @@
+Imports System.Reflection
+Imports System.Threading
+Imports MySql.Data.MySqlClient
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+Namespace IntraSell_Net_ImpEx.Tests
+
+    ''' <summary>
+    ''' Runs the program's forms on one UI thread, as the program does, and answers the message boxes and file
+    ''' dialogs that a job shows, keeping their texts.
+    ''' </summary>
+    Public Module TestSupport
+
+        Public ReadOnly Messages As New List(Of String)
+        Public Answer As DialogResult = DialogResult.Yes
+        Public FileToOpen As String
+
+        Private ui As SynchronizationContext
+        Private programGestartet As Boolean
+
+        Private Sub StarteUi()
+            Dim bereit As New ManualResetEvent(False)
+            Dim t As New Thread(Sub()
+                                    ui = New WindowsFormsSynchronizationContext()
+                                    SynchronizationContext.SetSynchronizationContext(ui)
+                                    Dim watcher As New Windows.Forms.Timer With {.Interval = 100}
+                                    AddHandler watcher.Tick, AddressOf Beantworte
+                                    watcher.Start()
+                                    bereit.Set()
+                                    Application.Run()
+                                End Sub)
+            t.SetApartmentState(ApartmentState.STA)
+            t.IsBackground = True
+            t.Start()
+            bereit.WaitOne()
+        End Sub
+
+        Private Sub Beantworte(sender As Object, e As EventArgs)
+            For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                Dim typ = f.GetType()
+                If typ.Name = "MessageBoxForm" Then
+                    Messages.Add(CStr(typ.GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(f)))
+                    Dim buttons = f.Controls.OfType(Of Button)()
+                    Dim b = If(buttons.FirstOrDefault(Function(x) x.DialogResult = Answer), buttons.First())
+                    b.PerformClick()
+                ElseIf typ.Name = "DialogForm" Then
+                    Dim dialog = typ.GetField("owner", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(f)
+                    Dim feld = GetType(FileDialog).GetField("fileNameComboBox", BindingFlags.Instance Or BindingFlags.NonPublic)
+                    CType(feld.GetValue(dialog), ComboBox).Text = FileToOpen
+                    Dim ok = GetType(FileDialog).GetField("openSaveButton", BindingFlags.Instance Or BindingFlags.NonPublic)
+                    CType(ok.GetValue(dialog), Button).PerformClick()
+                End If
+            Next
+        End Sub
+
+        Public Sub OnUi(action As Action)
+            OnUi(Function()
+                     action()
+                     Return True
+                 End Function)
+        End Sub
+
+        Public Function OnUi(Of T)(f As Func(Of T)) As T
+            If ui Is Nothing Then StarteUi()
+            Dim ergebnis As T
+            Dim fehler As Exception = Nothing
+            ui.Send(Sub()
+                        Try
+                            ergebnis = f()
+                            Application.DoEvents()
+                        Catch ex As Exception
+                            fehler = ex
+                        End Try
+                    End Sub, Nothing)
+            If fehler IsNot Nothing Then Throw New TargetInvocationException(fehler.Message, fehler)
+            Return ergebnis
+        End Function
+
+        ''' <summary>
+        ''' Opens the main window as the program's start does, once a run, with every right granted to the signed-in
+        ''' employee, so that each button shows.
+        ''' </summary>
+        Public Sub StartProgram()
+            If programGestartet Then Return
+            programGestartet = True
+            OnUi(Sub() My.MyProject.Forms.AbstractMenuForm.Show())
+            Exec("INSERT IGNORE INTO `ofMitarbeiter-Rechte` VALUES (1,'Artikel'),(1,'Kunden'),(1,'Buchhaltung'),(1,'Lager'),(1,'Administrator')")
+            OnUi(Sub() My.MyProject.Forms.AbstractMenuForm.Activate())
+        End Sub
+
+        Private Function Befehl(sql As String, values() As Object) As MySqlCommand
+            Dim c As New MySqlCommand(sql, New MySqlConnection(IntraSell_DLL.FunctionsDB.GetConnString()))
+            For i = 0 To values.Length - 1
+                c.Parameters.AddWithValue("p" & i, values(i))
+            Next
+            c.Connection.Open()
+            Return c
+        End Function
+
+        Public Sub Exec(sql As String, ParamArray values() As Object)
+            Using c = Befehl(sql, values), conn = c.Connection
+                c.ExecuteNonQuery()
+            End Using
+        End Sub
+
+        Public Function Scalar(sql As String, ParamArray values() As Object) As Object
+            Using c = Befehl(sql, values), conn = c.Connection
+                Return c.ExecuteScalar()
+            End Using
+        End Function
+
+        Public Function Query(sql As String, ParamArray values() As Object) As DataTable
+            Using c = Befehl(sql, values), conn = c.Connection
+                Dim t As New DataTable
+                t.Load(c.ExecuteReader())
+                Return t
+            End Using
+        End Function
+    End Module
+End Namespace
