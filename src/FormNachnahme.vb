@@ -333,7 +333,7 @@ ORDER BY AuszugsGruppe
             mnummer = "*" & suche & "%"
         End If
 
-        m = "(nummer like '" & mnummer & "')"
+        m = "((nummer like '" & mnummer & "')"
         m += "or (KundNr like '" & suche & "')"
         If CheckSucheKundennamen.Checked Then
             m += "or (KundenNamen like '%" & suche & "%')"
@@ -343,9 +343,9 @@ ORDER BY AuszugsGruppe
         End If
 
         If cbNacherfassung.Checked Then
-            m += $" and Bezahlt <> 0"
+            m += $") and Bezahlt <> 0"
         Else
-            m += $" and Bezahlt = 0"
+            m += $") and Bezahlt = 0"
         End If
         AddinkreditkartenachnameErfCheckBindingSource.Filter = m
         AddinkreditkartenachnameErfCheckBindingSource.ResetBindings(False)

@@ -63,7 +63,7 @@ COLLATE='utf8_general_ci'
         Dim dtGLS = OpenRecordsetInMemory("select CSV from addin_gls_Email_log_ok")
         For Each row In dtGLS.Rows
 
-            ' Re-armed for each row because the handler switches error handling off.
+            ' Re-armed for each row; the handler resets the error, so later rows are caught too.
             On Error GoTo R1
             Nummer = ""
             Paketnummer = ""
@@ -104,7 +104,7 @@ R1:
             fehler = fehler + 1
             Debug.Print(Err.Description)
             MsgBox(Err.Description)
-            On Error GoTo 0
+            On Error GoTo -1
 weiter:
         Next
 
