@@ -315,6 +315,7 @@ Partial Class FormBMD
         '
         'DataGridViewExport
         '
+        Me.DataGridViewExport.AllowUserToAddRows = False
         Me.DataGridViewExport.AutoGenerateColumns = False
         Me.DataGridViewExport.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridViewExport.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.KontoDataGridViewTextBoxColumn, Me.MATCHCODEDataGridViewTextBoxColumn, Me.KundennameDataGridViewTextBoxColumn, Me.StrasseDataGridViewTextBoxColumn, Me.Land, Me.PLZDataGridViewTextBoxColumn, Me.OrtDataGridViewTextBoxColumn, Me.TelDataGridViewTextBoxColumn, Me.FaxDataGridViewTextBoxColumn, Me.EmailDataGridViewTextBoxColumn, Me.UidnrDataGridViewTextBoxColumn, Me.KontenartDataGridViewTextBoxColumn})
@@ -415,6 +416,7 @@ Partial Class FormBMD
         '
         'DataGridViewBuchungen
         '
+        Me.DataGridViewBuchungen.AllowUserToAddRows = False
         Me.DataGridViewBuchungen.AutoGenerateColumns = False
         Me.DataGridViewBuchungen.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridViewBuchungen.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Satzart, Me.KontoDataGridViewTextBoxColumn1, Me.buchdatum, Me.gkonto, Me.belegdatum, Me.BelegnrDataGridViewTextBoxColumn, Me.buchcode, Me.DataGridViewTextBoxColumn3, Me._text, Me.betrag, Me.prozent, Me.OpbetragDataGridViewTextBoxColumn, Me.steuer, Me.DataGridViewTextBoxColumn6, Me.filiale})
@@ -541,6 +543,7 @@ Partial Class FormBMD
         '
         'DataGridViewZahlungen
         '
+        Me.DataGridViewZahlungen.AllowUserToAddRows = False
         Me.DataGridViewZahlungen.AutoGenerateColumns = False
         Me.DataGridViewZahlungen.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridViewZahlungen.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn5, Me.buchsymbol_zahlungen})
@@ -598,6 +601,7 @@ Partial Class FormBMD
         '
         'DataGridViewKondetzuordnung
         '
+        Me.DataGridViewKondetzuordnung.AllowUserToAddRows = False
         Me.DataGridViewKondetzuordnung.AutoGenerateColumns = False
         Me.DataGridViewKondetzuordnung.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridViewKondetzuordnung.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.ID, Me.Kundengruppe, Me.Konto, Me.Steuercode, Me.IDDataGridViewTextBoxColumn, Me.KundengruppeDataGridViewTextBoxColumn, Me.KontoDataGridViewTextBoxColumn2, Me.SteuercodeDataGridViewTextBoxColumn})
@@ -689,6 +693,7 @@ Partial Class FormBMD
         Me.DataGridView1.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
             Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right, System.Windows.Forms.AnchorStyles)
+        Me.DataGridView1.AllowUserToAddRows = False
         Me.DataGridView1.AutoGenerateColumns = False
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.KontoDataGridViewTextBoxColumn3, Me.BezeichnungDataGridViewTextBoxColumn, Me.LandIso2, Me.DataGridViewTextBoxColumn7, Me.UstSatzDataGridViewTextBoxColumn, Me.FilialeDataGridViewTextBoxColumn, Me.LandNameDataGridViewTextBoxColumn})

@@ -170,6 +170,7 @@ Partial Class FormGLS
         '
         'DataGridViewExport
         '
+        Me.DataGridViewExport.AllowUserToAddRows = False
         Me.DataGridViewExport.AutoGenerateColumns = False
         Me.DataGridViewExport.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridViewExport.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.IDNummerDataGridViewTextBoxColumn, Me.Kundennummer, Me.AnredeDataGridViewTextBoxColumn, Me.Name1DataGridViewTextBoxColumn, Me.Name2DataGridViewTextBoxColumn, Me.Name3DataGridViewTextBoxColumn, Me.StraßeDataGridViewTextBoxColumn, Me.LänderkennzeichenDataGridViewTextBoxColumn, Me.PostleitzahlDataGridViewTextBoxColumn, Me.OrtDataGridViewTextBoxColumn, Me.TelefonnummerDataGridViewTextBoxColumn, Me.Email, Me.BetragDataGridViewTextBoxColumn, Me.ProduktartDataGridViewTextBoxColumn, Me.MandantNrDataGridViewTextBoxColumn})

@@ -248,6 +248,7 @@ Partial Class FormNachnahme
         Me.DataGridView_NachnameErf_Eingang.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
             Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right, System.Windows.Forms.AnchorStyles)
+        Me.DataGridView_NachnameErf_Eingang.AllowUserToAddRows = False
         Me.DataGridView_NachnameErf_Eingang.AutoGenerateColumns = False
         Me.DataGridView_NachnameErf_Eingang.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView_NachnameErf_Eingang.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.AuszugsGruppeDataGridViewTextBoxColumn, Me.NrDataGridViewTextBoxColumn, Me.AuszugsdatumDataGridViewTextBoxColumn, Me.KundNrDataGridViewTextBoxColumn, Me.AuftragNrDataGridViewTextBoxColumn, Me.NNBetragDataGridViewTextBoxColumn, Me.ExportiertDataGridViewCheckBoxColumn, Me.ErfDatumDataGridViewTextBoxColumn})
@@ -323,6 +324,7 @@ Partial Class FormNachnahme
         '
         'DataGridViewBMDBuchungen
         '
+        Me.DataGridViewBMDBuchungen.AllowUserToAddRows = False
         Me.DataGridViewBMDBuchungen.AutoGenerateColumns = False
         Me.DataGridViewBMDBuchungen.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridViewBMDBuchungen.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.SatzartDataGridViewTextBoxColumn, Me.GkontoDataGridViewTextBoxColumn, Me.KontoDataGridViewTextBoxColumn, Me.BelegnrDataGridViewTextBoxColumn, Me.BetragDataGridViewTextBoxColumn, Me.TextDataGridViewTextBoxColumn, Me.BuchsymbolDataGridViewTextBoxColumn, Me.BelegdatumDataGridViewTextBoxColumn, Me.BuchcodeDataGridViewTextBoxColumn, Me.BuchdatumDataGridViewTextBoxColumn, Me.MwstDataGridViewTextBoxColumn, Me.SkontopzDataGridViewTextBoxColumn})
@@ -533,6 +535,7 @@ Partial Class FormNachnahme
         '
         'DataGridViewOffeneRechnungen
         '
+        Me.DataGridViewOffeneRechnungen.AllowUserToAddRows = False
         Me.DataGridViewOffeneRechnungen.AutoGenerateColumns = False
         Me.DataGridViewOffeneRechnungen.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridViewOffeneRechnungen.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.NummerDataGridViewTextBoxColumn, Me.KundNrDataGridViewTextBoxColumn1, Me.KundenNamenDataGridViewTextBoxColumn, Me.TotalDataGridViewTextBoxColumn, Me.DatumDataGridViewTextBoxColumn, Me.BezahltDataGridViewCheckBoxColumn, Me.WohinDataGridViewTextBoxColumn, Me.TypDataGridViewTextBoxColumn})

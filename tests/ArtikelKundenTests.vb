@@ -29,15 +29,9 @@ Namespace IntraSell_Net_ImpEx.Tests
             Return String.Join(vbCrLf, zeilen)
         End Function
 
-        ''' <summary>
-        ''' The grid's rows, each as its columns' values joined by ";". They are read from the list the
-        ''' grid is bound to (less the row a new entry would take), as under Mono the grid's own rows
-        ''' miss the last row added to that list.
-        ''' </summary>
+        ''' <summary>The grid's rows, each as its cells' values joined by ";".</summary>
         Private Shared Function Zeilen(grid As DataGridView) As String()
-            Dim spalten = grid.Columns.Cast(Of DataGridViewColumn).Select(Function(c) c.DataPropertyName).ToList()
-            Return CType(grid.DataSource, BindingSource).List.Cast(Of DataRowView).Where(Function(r) Not r.IsNew).
-                Select(Function(r) String.Join(";", spalten.Select(Function(s) r(s)))).ToArray()
+            Return grid.Rows.Cast(Of DataGridViewRow).Select(Function(r) String.Join(";", r.Cells.Cast(Of DataGridViewCell).Select(Function(c) c.Value))).ToArray()
         End Function
 
         Private Shared Function Nummern(grid As DataGridView) As String()

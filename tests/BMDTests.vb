@@ -5,9 +5,7 @@ Namespace IntraSell_Net_ImpEx.Tests
     Public Class BMDTests
 
         ''' <summary>
-        ''' Opens FormBMD from the main window's button, as a user with the right "Buchhaltung". The account grids get
-        ''' no new-row line: Mono's DataGridView, bound to an empty table that takes new rows, starts a new row when the
-        ''' first row comes in, which the save would then store (a fault of Mono, not of the program).
+        ''' Opens FormBMD from the main window's button, as a user with the right "Buchhaltung".
         ''' </summary>
         Private Function OeffneBMD() As FormBMD
             StartProgram()
@@ -15,8 +13,6 @@ Namespace IntraSell_Net_ImpEx.Tests
             Exec("INSERT IGNORE INTO mandant (IDNR, Firma) VALUES (1, 'BMD Eins'), (2, 'BMD Zwei'), (3, 'BMD Drei')")
             Return OnUi(Function()
                             Dim f = My.MyProject.Forms.FormBMD
-                            f.DataGridViewKondetzuordnung.AllowUserToAddRows = False
-                            f.DataGridView1.AllowUserToAddRows = False
                             Dim menu = My.MyProject.Forms.AbstractMenuForm
                             menu.Activate()
                             menu.ButtonBMD.PerformClick()

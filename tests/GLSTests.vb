@@ -18,14 +18,11 @@ Namespace IntraSell_Net_ImpEx.Tests
                         End Function)
         End Function
 
-        ''' <summary>
-        ''' The preview's rows of this test's orders: order number and Name1. They are read from the list the grid is
-        ''' bound to (less a pending new entry), as under Mono the grid's own rows lag behind that list.
-        ''' </summary>
+        ''' <summary>The preview's rows of this test's orders: order number and Name1.</summary>
         Private Function Vorschau(f As FormGLS) As String()
-            Return OnUi(Function() f.GLSExportBindingSource.List.Cast(Of DataRowView).
-                            Where(Function(r) Not r.IsNew AndAlso CInt(r("ID-Nummer")) \ 10 = 9000).
-                            Select(Function(r) CStr(r("ID-Nummer") & " " & r("Name1"))).ToArray())
+            Return OnUi(Function() f.DataGridViewExport.Rows.Cast(Of DataGridViewRow).
+                            Where(Function(r) CInt(r.Cells(0).Value) \ 10 = 9000).
+                            Select(Function(r) CStr(r.Cells(0).Value & " " & r.Cells(3).Value)).ToArray())
         End Function
 
         Private Function Importiere(f As FormGLS, inhalt As String) As List(Of String)

@@ -37,18 +37,13 @@ Namespace IntraSell_Net_ImpEx.Tests
         End Sub
 
         ''' <summary>
-        ''' Opens the payment entry from the main window's button, as a user with the right does. Its grids get no
-        ''' new-row line: Mono's DataGridView, bound to an empty table that takes new rows, starts a new row when the
-        ''' first row comes in and then misses the rows after it (a fault of Mono, not of the program).
+        ''' Opens the payment entry from the main window's button, as a user with the right does.
         ''' </summary>
         Private Shared Function Oeffnen() As FormNachnahme
             StartProgram()
             Exec("INSERT IGNORE INTO `ofMitarbeiter-Rechte` VALUES (1, 'Buchhaltung')")
             Return OnUi(Function()
                             Dim f = My.MyProject.Forms.FormNachnahme
-                            For Each g In {f.DataGridViewOffeneRechnungen, f.DataGridView_NachnameErf_Eingang, f.DataGridViewBMDBuchungen}
-                                g.AllowUserToAddRows = False
-                            Next
                             Dim menu = My.MyProject.Forms.AbstractMenuForm
                             menu.Activate()
                             menu.ButtonNN.PerformClick()
