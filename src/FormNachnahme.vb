@@ -434,6 +434,7 @@ ORDER BY AuszugsGruppe
         Try
 
             FormZahlungseingang.Show()
+            RemoveHandler FormZahlungseingang.ZahlungErfasst, AddressOf PayPalZahlungErfasst
             AddHandler FormZahlungseingang.ZahlungErfasst, AddressOf PayPalZahlungErfasst
 
         Catch ex As Exception

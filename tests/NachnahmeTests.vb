@@ -311,6 +311,8 @@ Namespace IntraSell_Net_ImpEx.Tests
             Exec("INSERT INTO addin_zahlungseingang (KontoNr, Datum, Kundenname, AuftragNr, Betrag) VALUES ('Paypal', @p0, 'Eva', 20299051, 77), ('Paypal', @p0, 'Eva', 20299051, 5)", Heute.AddDays(-1))
             Try
                 Dim z = OeffnenImport("T20")
+                ' Opened a second time from the menu, the import still records each payment once.
+                OnUi(Sub() My.MyProject.Forms.FormNachnahme.PaypalImportToolStripMenuItem.PerformClick())
                 OnUi(Sub() z.ZahlungenZuordnenToolStripMenuItem.PerformClick())
                 Assert.Equal("Es wurden 1 Datensätze zugeordnet!", Messages.Last())
                 Assert.Equal("77,00", Zeile("SELECT Betrag FROM addin_zahlungseingang WHERE ZahlungZugeordnet"))
