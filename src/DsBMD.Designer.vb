@@ -316,52 +316,6 @@ End Class
 Namespace DsBMDTableAdapters
     
     '''<summary>
-    '''What the table adapters below share: the connection, ClearBeforeFill and a MySqlDataAdapter
-    '''that fills and saves the table.
-    '''</summary>
-    <Global.System.ComponentModel.DesignerCategoryAttribute("code")>  _
-    Public MustInherit Class TableAdapterBase
-        Inherits Global.System.ComponentModel.Component
-        
-        Protected ReadOnly Adapter As New MySqlDataAdapter()
-        
-        Friend Property Connection() As MySqlConnection
-        
-        Public Property ClearBeforeFill() As Boolean = true
-        
-        Protected Function FillTable(ByVal dataTable As Global.System.Data.DataTable, ByVal sql As String, ByVal ParamArray parameters() As MySqlParameter) As Integer
-            Me.Adapter.SelectCommand = New MySqlCommand(sql, Me.Connection)
-            Me.Adapter.SelectCommand.Parameters.AddRange(parameters)
-            If (Me.ClearBeforeFill = true) Then
-                dataTable.Clear
-            End If
-            Return Me.Adapter.Fill(dataTable)
-        End Function
-        
-        Protected Function UpdateTable(ByVal dataTable As Global.System.Data.DataTable) As Integer
-            For Each cmd As MySqlCommand In New MySqlCommand() {Me.Adapter.InsertCommand, Me.Adapter.UpdateCommand, Me.Adapter.DeleteCommand}
-                If (Not (cmd) Is Nothing) Then
-                    cmd.Connection = Me.Connection
-                End If
-            Next
-            Return Me.Adapter.Update(dataTable)
-        End Function
-        
-        'A command whose parameter @Name takes the row's value of column Name, @Original_Name the value the row was read with.
-        Protected Shared Function Command(ByVal sql As String, ByVal ParamArray columns() As String) As MySqlCommand
-            Dim cmd As New MySqlCommand(sql)
-            For Each column As String In columns
-                Dim p As New MySqlParameter() With {.ParameterName = "@" & column, .SourceColumn = column.Replace("Original_", "")}
-                If column.StartsWith("Original_") Then
-                    p.SourceVersion = Global.System.Data.DataRowVersion.Original
-                End If
-                cmd.Parameters.Add(p)
-            Next
-            Return cmd
-        End Function
-    End Class
-    
-    '''<summary>
     '''Represents the connection and commands used to retrieve and save data.
     '''</summary>
     Partial Public Class impexbmd_varsTableAdapter

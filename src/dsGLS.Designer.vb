@@ -147,91 +147,15 @@ Namespace dsGLSTableAdapters
     '''<summary>
     '''Represents the connection and commands used to retrieve and save data.
     '''</summary>
-    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     Global.System.ComponentModel.ToolboxItem(true),  _
-     Global.System.ComponentModel.DataObjectAttribute(true),  _
-     Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
     Partial Public Class GLSExportTableAdapter
-        Inherits Global.System.ComponentModel.Component
+        Inherits TableAdapterBase
         
-        Private WithEvents _adapter As Global.MySql.Data.MySqlClient.MySqlDataAdapter
-        
-        Private _connection As Global.MySql.Data.MySqlClient.MySqlConnection
-        
-        Private _commandCollection() As Global.MySql.Data.MySqlClient.MySqlCommand
-        
-        Private _clearBeforeFill As Boolean
-        
-        Public Sub New()
-            MyBase.New
-            Me.ClearBeforeFill = true
-        End Sub
-        
-        Protected Friend ReadOnly Property Adapter() As Global.MySql.Data.MySqlClient.MySqlDataAdapter
-            Get
-                If (Me._adapter Is Nothing) Then
-                    Me.InitAdapter
-                End If
-                Return Me._adapter
-            End Get
-        End Property
-        
-        Friend Property Connection() As Global.MySql.Data.MySqlClient.MySqlConnection
-            Get
-                Return Me._connection
-            End Get
-            Set
-                Me._connection = value
-                Me.CommandCollection(0).Connection = value
-            End Set
-        End Property
-        
-        Protected ReadOnly Property CommandCollection() As Global.MySql.Data.MySqlClient.MySqlCommand()
-            Get
-                If (Me._commandCollection Is Nothing) Then
-                    Me.InitCommandCollection
-                End If
-                Return Me._commandCollection
-            End Get
-        End Property
-        
-        Public Property ClearBeforeFill() As Boolean
-            Get
-                Return Me._clearBeforeFill
-            End Get
-            Set
-                Me._clearBeforeFill = value
-            End Set
-        End Property
-        
-        Private Sub InitAdapter()
-            Me._adapter = New Global.MySql.Data.MySqlClient.MySqlDataAdapter()
-            Dim tableMapping As Global.System.Data.Common.DataTableMapping = New Global.System.Data.Common.DataTableMapping()
-            tableMapping.SourceTable = "Table"
-            tableMapping.DataSetTable = "GLSExport"
-            Me._adapter.TableMappings.Add(tableMapping)
-        End Sub
-        
-        Private Sub InitCommandCollection()
-            Me._commandCollection = New Global.MySql.Data.MySqlClient.MySqlCommand(0) {}
-            Me._commandCollection(0) = New Global.MySql.Data.MySqlClient.MySqlCommand()
-            Me._commandCollection(0).Connection = Me.Connection
-            Me._commandCollection(0).CommandText = "SELECT v.Nummer AS `ID-Nummer`, a.IDNR AS Kundennummer, a.Anrede, a.Name AS Name1, a.Vorname AS Name2, a.Firma AS Name3, "& _ 
+        Public Overloads Function Fill(ByVal dataTable As dsGLS.GLSExportDataTable) As Integer
+            Return Me.FillTable(dataTable, "SELECT v.Nummer AS `ID-Nummer`, a.IDNR AS Kundennummer, a.Anrede, a.Name AS Name1, a.Vorname AS Name2, a.Firma AS Name3, "& _ 
                 "a.Adresse AS `Straße`, l.IsoCode2 AS `Länderkennzeichen`, a.PLZ AS Postleitzahl, a.Ort, a.Tel AS Telefonnummer, a.Email, "& _ 
                 "v.SummeBrutto AS Betrag, '' AS Produktart, v.Mandant AS MandantNr "& _ 
                 "FROM buchVorgang v INNER JOIN ofAdressen a ON a.IDNR = IFNULL(v.KundNr2, v.KundNr) LEFT JOIN grLand l ON l.IDNR = a.Land "& _ 
-                "WHERE v.Typ = 'AU' AND v.abgeschlossen = 0 ORDER BY v.Nummer"
-            Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
-        End Sub
-        
-        <Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Fill, true)>  _
-        Public Overloads Overridable Function Fill(ByVal dataTable As dsGLS.GLSExportDataTable) As Integer
-            Me.Adapter.SelectCommand = Me.CommandCollection(0)
-            If (Me.ClearBeforeFill = true) Then
-                dataTable.Clear
-            End If
-            Dim returnValue As Integer = Me.Adapter.Fill(dataTable)
-            Return returnValue
+                "WHERE v.Typ = 'AU' AND v.abgeschlossen = 0 ORDER BY v.Nummer")
         End Function
     End Class
 End Namespace

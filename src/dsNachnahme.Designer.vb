@@ -302,286 +302,88 @@ Namespace dsNachnahmeTableAdapters
     '''<summary>
     '''Represents the connection and commands used to retrieve and save data.
     '''</summary>
-    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     Global.System.ComponentModel.ToolboxItem(true)>  _
     Partial Public Class addin_kreditkarte_nachnameerf_varsTableAdapter
-        Inherits Global.System.ComponentModel.Component
-        
-        Private _adapter As MySqlDataAdapter
-        
-        Private _clearBeforeFill As Boolean
+        Inherits TableAdapterBase
         
         Public Sub New()
-            MyBase.New
             ' One settings row: the update and delete need no key.
-            Me._adapter = New MySqlDataAdapter("SELECT AuszugsGruppe, AuszugsDatum, Buchungenfile FROM addin_kreditkarte_nachnameerf_vars", New MySqlConnection(IntraSell_DLL.FunctionsDB.GetConnString()))
-            Me._adapter.InsertCommand = New MySqlCommand("INSERT INTO addin_kreditkarte_nachnameerf_vars (AuszugsGruppe, AuszugsDatum, Buchungenfile) VALUES (@AuszugsGruppe, @AuszugsDatum, @Buchungenfile)")
-            Me._adapter.UpdateCommand = New MySqlCommand("UPDATE addin_kreditkarte_nachnameerf_vars SET AuszugsGruppe = @AuszugsGruppe, AuszugsDatum = @AuszugsDatum, Buchungenfile = @Buchungenfile")
-            For Each c As MySqlCommand In New MySqlCommand() {Me._adapter.InsertCommand, Me._adapter.UpdateCommand}
-                c.Parameters.Add("@AuszugsGruppe", MySqlDbType.VarChar, 0, "AuszugsGruppe")
-                c.Parameters.Add("@AuszugsDatum", MySqlDbType.Date, 0, "AuszugsDatum")
-                c.Parameters.Add("@Buchungenfile", MySqlDbType.VarChar, 0, "Buchungenfile")
-            Next
-            Me._adapter.DeleteCommand = New MySqlCommand("DELETE FROM addin_kreditkarte_nachnameerf_vars")
-            Me.ClearBeforeFill = true
+            Dim columns() As String = {"AuszugsGruppe:VarChar", "AuszugsDatum:Date", "Buchungenfile:VarChar"}
+            Me.Adapter.InsertCommand = Command("INSERT INTO addin_kreditkarte_nachnameerf_vars (AuszugsGruppe, AuszugsDatum, Buchungenfile) VALUES (@AuszugsGruppe, @AuszugsDatum, @Buchungenfile)", columns)
+            Me.Adapter.UpdateCommand = Command("UPDATE addin_kreditkarte_nachnameerf_vars SET AuszugsGruppe = @AuszugsGruppe, AuszugsDatum = @AuszugsDatum, Buchungenfile = @Buchungenfile", columns)
+            Me.Adapter.DeleteCommand = Command("DELETE FROM addin_kreditkarte_nachnameerf_vars")
         End Sub
         
-        Friend Property Connection() As MySqlConnection
-            Get
-                Return Me._adapter.SelectCommand.Connection
-            End Get
-            Set
-                For Each c As MySqlCommand In New MySqlCommand() {Me._adapter.SelectCommand, Me._adapter.InsertCommand, Me._adapter.UpdateCommand, Me._adapter.DeleteCommand}
-                    c.Connection = value
-                Next
-            End Set
-        End Property
-        
-        Public Property ClearBeforeFill() As Boolean
-            Get
-                Return Me._clearBeforeFill
-            End Get
-            Set
-                Me._clearBeforeFill = value
-            End Set
-        End Property
-        
-        Public Overridable Overloads Function Fill(ByVal dataTable As dsNachnahme.addin_kreditkarte_nachnameerf_varsDataTable) As Integer
-            If (Me.ClearBeforeFill = true) Then
-                dataTable.Clear
-            End If
-            Return Me._adapter.Fill(dataTable)
+        Public Overloads Function Fill(ByVal dataTable As dsNachnahme.addin_kreditkarte_nachnameerf_varsDataTable) As Integer
+            Return Me.FillTable(dataTable, "SELECT AuszugsGruppe, AuszugsDatum, Buchungenfile FROM addin_kreditkarte_nachnameerf_vars")
         End Function
         
-        Public Overridable Overloads Function Update(ByVal dataTable As dsNachnahme.addin_kreditkarte_nachnameerf_varsDataTable) As Integer
-            Return Me._adapter.Update(dataTable)
+        Public Overloads Function Update(ByVal dataTable As dsNachnahme.addin_kreditkarte_nachnameerf_varsDataTable) As Integer
+            Return Me.UpdateTable(dataTable)
         End Function
     End Class
     
     '''<summary>
     '''Represents the connection and commands used to retrieve and save data.
     '''</summary>
-    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     Global.System.ComponentModel.ToolboxItem(true)>  _
     Partial Public Class addin_kreditkarte_nachnameerf_eingangTableAdapter
-        Inherits Global.System.ComponentModel.Component
-        
-        Private _adapter As MySqlDataAdapter
-        
-        Private _clearBeforeFill As Boolean
+        Inherits TableAdapterBase
         
         Public Sub New()
-            MyBase.New
-            Me._adapter = New MySqlDataAdapter("SELECT Nr, AuszugsGruppe, Auszugsdatum, KundNr, AuftragNr, NNBetrag, Exportiert, ErfDatum FROM addin_kreditkarte_nachnameerf_eingang WHERE AuszugsGruppe = @AuszugsGruppe ORDER BY Nr", New MySqlConnection(IntraSell_DLL.FunctionsDB.GetConnString()))
-            Me._adapter.SelectCommand.Parameters.Add("@AuszugsGruppe", MySqlDbType.VarChar)
-            Me._adapter.InsertCommand = New MySqlCommand("INSERT INTO addin_kreditkarte_nachnameerf_eingang (AuszugsGruppe, Auszugsdatum, KundNr, AuftragNr, NNBetrag, Exportiert, ErfDatum) VALUES (@AuszugsGruppe, @Auszugsdatum, @KundNr, @AuftragNr, @NNBetrag, @Exportiert, @ErfDatum)")
-            Me._adapter.UpdateCommand = New MySqlCommand("UPDATE addin_kreditkarte_nachnameerf_eingang SET AuszugsGruppe = @AuszugsGruppe, Auszugsdatum = @Auszugsdatum, KundNr = @KundNr, AuftragNr = @AuftragNr, NNBetrag = @NNBetrag, Exportiert = @Exportiert, ErfDatum = @ErfDatum WHERE Nr = @Original_Nr")
-            For Each c As MySqlCommand In New MySqlCommand() {Me._adapter.InsertCommand, Me._adapter.UpdateCommand}
-                c.Parameters.Add("@AuszugsGruppe", MySqlDbType.VarChar, 0, "AuszugsGruppe")
-                c.Parameters.Add("@Auszugsdatum", MySqlDbType.Date, 0, "Auszugsdatum")
-                c.Parameters.Add("@KundNr", MySqlDbType.Int32, 0, "KundNr")
-                c.Parameters.Add("@AuftragNr", MySqlDbType.Int32, 0, "AuftragNr")
-                c.Parameters.Add("@NNBetrag", MySqlDbType.Decimal, 0, "NNBetrag")
-                c.Parameters.Add("@Exportiert", MySqlDbType.Byte, 0, "Exportiert")
-                c.Parameters.Add("@ErfDatum", MySqlDbType.DateTime, 0, "ErfDatum")
-            Next
-            Me._adapter.DeleteCommand = New MySqlCommand("DELETE FROM addin_kreditkarte_nachnameerf_eingang WHERE Nr = @Original_Nr")
-            For Each c As MySqlCommand In New MySqlCommand() {Me._adapter.UpdateCommand, Me._adapter.DeleteCommand}
-                c.Parameters.Add("@Original_Nr", MySqlDbType.Int32, 0, "Nr").SourceVersion = Global.System.Data.DataRowVersion.Original
-            Next
-            Me.ClearBeforeFill = true
+            Dim columns() As String = {"AuszugsGruppe:VarChar", "Auszugsdatum:Date", "KundNr:Int32", "AuftragNr:Int32", "NNBetrag:Decimal", "Exportiert:Byte", "ErfDatum:DateTime"}
+            Me.Adapter.InsertCommand = Command("INSERT INTO addin_kreditkarte_nachnameerf_eingang (AuszugsGruppe, Auszugsdatum, KundNr, AuftragNr, NNBetrag, Exportiert, ErfDatum) VALUES (@AuszugsGruppe, @Auszugsdatum, @KundNr, @AuftragNr, @NNBetrag, @Exportiert, @ErfDatum)", columns)
+            Me.Adapter.UpdateCommand = Command("UPDATE addin_kreditkarte_nachnameerf_eingang SET AuszugsGruppe = @AuszugsGruppe, Auszugsdatum = @Auszugsdatum, KundNr = @KundNr, AuftragNr = @AuftragNr, NNBetrag = @NNBetrag, Exportiert = @Exportiert, ErfDatum = @ErfDatum WHERE Nr = @Original_Nr", columns.Concat({"Original_Nr:Int32"}).ToArray())
+            Me.Adapter.DeleteCommand = Command("DELETE FROM addin_kreditkarte_nachnameerf_eingang WHERE Nr = @Original_Nr", "Original_Nr:Int32")
         End Sub
         
-        Friend Property Connection() As MySqlConnection
-            Get
-                Return Me._adapter.SelectCommand.Connection
-            End Get
-            Set
-                For Each c As MySqlCommand In New MySqlCommand() {Me._adapter.SelectCommand, Me._adapter.InsertCommand, Me._adapter.UpdateCommand, Me._adapter.DeleteCommand}
-                    c.Connection = value
-                Next
-            End Set
-        End Property
-        
-        Public Property ClearBeforeFill() As Boolean
-            Get
-                Return Me._clearBeforeFill
-            End Get
-            Set
-                Me._clearBeforeFill = value
-            End Set
-        End Property
-        
-        Public Overridable Overloads Function Fill(ByVal dataTable As dsNachnahme.addin_kreditkarte_nachnameerf_eingangDataTable, ByVal AuszugsGruppe As String) As Integer
-            Me._adapter.SelectCommand.Parameters(0).Value = AuszugsGruppe
-            If (Me.ClearBeforeFill = true) Then
-                dataTable.Clear
-            End If
-            Return Me._adapter.Fill(dataTable)
+        Public Overloads Function Fill(ByVal dataTable As dsNachnahme.addin_kreditkarte_nachnameerf_eingangDataTable, ByVal AuszugsGruppe As String) As Integer
+            Return Me.FillTable(dataTable, "SELECT Nr, AuszugsGruppe, Auszugsdatum, KundNr, AuftragNr, NNBetrag, Exportiert, ErfDatum FROM addin_kreditkarte_nachnameerf_eingang WHERE AuszugsGruppe = @AuszugsGruppe ORDER BY Nr", _
+                New MySqlParameter("@AuszugsGruppe", MySqlDbType.VarChar) With {.Value = AuszugsGruppe})
         End Function
         
-        Public Overridable Overloads Function Update(ByVal dataTable As dsNachnahme.addin_kreditkarte_nachnameerf_eingangDataTable) As Integer
-            Return Me._adapter.Update(dataTable)
+        Public Overloads Function Update(ByVal dataTable As dsNachnahme.addin_kreditkarte_nachnameerf_eingangDataTable) As Integer
+            Return Me.UpdateTable(dataTable)
         End Function
         
-        Public Overridable Overloads Function Insert(ByVal AuszugsGruppe As String, ByVal Auszugsdatum As Date, ByVal KundNr As Integer, ByVal AuftragNr As Integer, ByVal NNBetrag As Decimal, ByVal Exportiert As Boolean, ByVal ErfDatum As Date) As Integer
-            Dim cmd As MySqlCommand = Me._adapter.InsertCommand
-            Dim values() As Object = {AuszugsGruppe, Auszugsdatum, KundNr, AuftragNr, NNBetrag, Exportiert, ErfDatum}
-            For i As Integer = 0 To values.Length - 1
-                cmd.Parameters(i).Value = values(i)
-            Next
-            Dim previousConnectionState As Global.System.Data.ConnectionState = cmd.Connection.State
-            If ((cmd.Connection.State And Global.System.Data.ConnectionState.Open) <> Global.System.Data.ConnectionState.Open) Then
-                cmd.Connection.Open
-            End If
-            Try 
-                Return cmd.ExecuteNonQuery
-            Finally
-                If (previousConnectionState = Global.System.Data.ConnectionState.Closed) Then
-                    cmd.Connection.Close
-                End If
-            End Try
+        Public Overloads Function Insert(ByVal AuszugsGruppe As String, ByVal Auszugsdatum As Date, ByVal KundNr As Integer, ByVal AuftragNr As Integer, ByVal NNBetrag As Decimal, ByVal Exportiert As Boolean, ByVal ErfDatum As Date) As Integer
+            Return Me.Execute(Me.Adapter.InsertCommand, AuszugsGruppe, Auszugsdatum, KundNr, AuftragNr, NNBetrag, Exportiert, ErfDatum)
         End Function
     End Class
     
     '''<summary>
     '''Represents the connection and commands used to retrieve and save data.
     '''</summary>
-    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     Global.System.ComponentModel.ToolboxItem(true)>  _
     Partial Public Class addin_kreditkarte_nachnameErf_CheckTableAdapter
-        Inherits Global.System.ComponentModel.Component
+        Inherits TableAdapterBase
         
-        Private _adapter As MySqlDataAdapter
-        
-        Private _clearBeforeFill As Boolean
-        
-        Public Sub New()
-            MyBase.New
-            ' The orders since a date with their customers' names; wohin holds the invoice made from the order.
-            Me._adapter = New MySqlDataAdapter("SELECT v.Nummer, v.KundNr, CONCAT_WS(' ', a.Firma, a.Vorname, a.Name) AS KundenNamen, v.SummeBrutto AS Total, v.Datum, v.bezahlt AS Bezahlt, v.wohin AS Wohin, v.Typ FROM buchVorgang v LEFT JOIN ofAdressen a ON a.IDNR = v.KundNr WHERE v.Typ = 'AU' AND v.Datum >= @Datum ORDER BY v.Nummer", New MySqlConnection(IntraSell_DLL.FunctionsDB.GetConnString()))
-            Me._adapter.SelectCommand.Parameters.Add("@Datum", MySqlDbType.DateTime)
-            Me.ClearBeforeFill = true
-        End Sub
-        
-        Friend Property Connection() As MySqlConnection
-            Get
-                Return Me._adapter.SelectCommand.Connection
-            End Get
-            Set
-                Me._adapter.SelectCommand.Connection = value
-            End Set
-        End Property
-        
-        Public Property ClearBeforeFill() As Boolean
-            Get
-                Return Me._clearBeforeFill
-            End Get
-            Set
-                Me._clearBeforeFill = value
-            End Set
-        End Property
-        
-        Public Overridable Overloads Function Fill(ByVal dataTable As dsNachnahme.addin_kreditkarte_nachnameErf_CheckDataTable, ByVal Datum As Date) As Integer
-            Me._adapter.SelectCommand.Parameters(0).Value = Datum
-            If (Me.ClearBeforeFill = true) Then
-                dataTable.Clear
-            End If
-            Return Me._adapter.Fill(dataTable)
+        ' The orders since a date with their customers' names; wohin holds the invoice made from the order.
+        Public Overloads Function Fill(ByVal dataTable As dsNachnahme.addin_kreditkarte_nachnameErf_CheckDataTable, ByVal Datum As Date) As Integer
+            Return Me.FillTable(dataTable, "SELECT v.Nummer, v.KundNr, CONCAT_WS(' ', a.Firma, a.Vorname, a.Name) AS KundenNamen, v.SummeBrutto AS Total, v.Datum, v.bezahlt AS Bezahlt, v.wohin AS Wohin, v.Typ FROM buchVorgang v LEFT JOIN ofAdressen a ON a.IDNR = v.KundNr WHERE v.Typ = 'AU' AND v.Datum >= @Datum ORDER BY v.Nummer", _
+                New MySqlParameter("@Datum", MySqlDbType.DateTime) With {.Value = Datum})
         End Function
     End Class
     
     '''<summary>
     '''Represents the connection and commands used to retrieve and save data.
     '''</summary>
-    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     Global.System.ComponentModel.ToolboxItem(true)>  _
     Partial Public Class BMDExportTableAdapter
-        Inherits Global.System.ComponentModel.Component
+        Inherits TableAdapterBase
         
-        Private _adapter As MySqlDataAdapter
-        
-        Private _clearBeforeFill As Boolean
-        
-        Public Sub New()
-            MyBase.New
-            ' The entries not yet exported as BMD booking lines: the customer's account (konto) against the
-            ' statement group (gkonto), credit side (buchcode 2), bank symbol, no tax or discount.
-            Me._adapter = New MySqlDataAdapter("SELECT 0 AS satzart, AuszugsGruppe AS gkonto, KundNr AS konto, AuftragNr AS belegnr, NNBetrag AS betrag, CONCAT('Zahlung ', AuftragNr) AS text, 'BK' AS buchsymbol, DATE_FORMAT(Auszugsdatum, '%d.%m.%Y') AS belegdatum, 2 AS buchcode, DATE_FORMAT(Auszugsdatum, '%d.%m.%Y') AS buchdatum, 0 AS mwst, 0 AS skontopz FROM addin_kreditkarte_nachnameerf_eingang WHERE Exportiert = 0 OR Exportiert IS NULL ORDER BY Nr", New MySqlConnection(IntraSell_DLL.FunctionsDB.GetConnString()))
-            Me.ClearBeforeFill = true
-        End Sub
-        
-        Friend Property Connection() As MySqlConnection
-            Get
-                Return Me._adapter.SelectCommand.Connection
-            End Get
-            Set
-                Me._adapter.SelectCommand.Connection = value
-            End Set
-        End Property
-        
-        Public Property ClearBeforeFill() As Boolean
-            Get
-                Return Me._clearBeforeFill
-            End Get
-            Set
-                Me._clearBeforeFill = value
-            End Set
-        End Property
-        
-        Public Overridable Overloads Function Fill(ByVal dataTable As dsNachnahme.BMDExportDataTable) As Integer
-            If (Me.ClearBeforeFill = true) Then
-                dataTable.Clear
-            End If
-            Return Me._adapter.Fill(dataTable)
+        ' The entries not yet exported as BMD booking lines: the customer's account (konto) against the
+        ' statement group (gkonto), credit side (buchcode 2), bank symbol, no tax or discount.
+        Public Overloads Function Fill(ByVal dataTable As dsNachnahme.BMDExportDataTable) As Integer
+            Return Me.FillTable(dataTable, "SELECT 0 AS satzart, AuszugsGruppe AS gkonto, KundNr AS konto, AuftragNr AS belegnr, NNBetrag AS betrag, CONCAT('Zahlung ', AuftragNr) AS text, 'BK' AS buchsymbol, DATE_FORMAT(Auszugsdatum, '%d.%m.%Y') AS belegdatum, 2 AS buchcode, DATE_FORMAT(Auszugsdatum, '%d.%m.%Y') AS buchdatum, 0 AS mwst, 0 AS skontopz FROM addin_kreditkarte_nachnameerf_eingang WHERE Exportiert = 0 OR Exportiert IS NULL ORDER BY Nr")
         End Function
     End Class
     
     '''<summary>
     '''Represents the connection and commands used to retrieve and save data.
     '''</summary>
-    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     Global.System.ComponentModel.ToolboxItem(true)>  _
     Partial Public Class addin_zahlungseingangTableAdapter
-        Inherits Global.System.ComponentModel.Component
+        Inherits TableAdapterBase
         
-        Private _adapter As MySqlDataAdapter
-        
-        Private _clearBeforeFill As Boolean
-        
-        Public Sub New()
-            MyBase.New
-            Me._adapter = New MySqlDataAdapter("SELECT Nr, KontoNr AS Kontonr, Datum, Kundenname, KundNr, AuftragNr, Betrag, ZahlungZugeordnet, AuszugsGruppe, ImportiertAm FROM addin_zahlungseingang WHERE Datum >= @Von AND Datum <= @Bis ORDER BY Datum, Nr", New MySqlConnection(IntraSell_DLL.FunctionsDB.GetConnString()))
-            Me._adapter.SelectCommand.Parameters.Add("@Von", MySqlDbType.DateTime)
-            Me._adapter.SelectCommand.Parameters.Add("@Bis", MySqlDbType.DateTime)
-            Me.ClearBeforeFill = true
-        End Sub
-        
-        Friend Property Connection() As MySqlConnection
-            Get
-                Return Me._adapter.SelectCommand.Connection
-            End Get
-            Set
-                Me._adapter.SelectCommand.Connection = value
-            End Set
-        End Property
-        
-        Public Property ClearBeforeFill() As Boolean
-            Get
-                Return Me._clearBeforeFill
-            End Get
-            Set
-                Me._clearBeforeFill = value
-            End Set
-        End Property
-        
-        Public Overridable Overloads Function Fill(ByVal dataTable As dsNachnahme.addin_zahlungseingangDataTable, ByVal Von As Date, ByVal Bis As Date) As Integer
-            Me._adapter.SelectCommand.Parameters(0).Value = Von
-            Me._adapter.SelectCommand.Parameters(1).Value = Bis
-            If (Me.ClearBeforeFill = true) Then
-                dataTable.Clear
-            End If
-            Return Me._adapter.Fill(dataTable)
+        Public Overloads Function Fill(ByVal dataTable As dsNachnahme.addin_zahlungseingangDataTable, ByVal Von As Date, ByVal Bis As Date) As Integer
+            Return Me.FillTable(dataTable, "SELECT Nr, KontoNr AS Kontonr, Datum, Kundenname, KundNr, AuftragNr, Betrag, ZahlungZugeordnet, AuszugsGruppe, ImportiertAm FROM addin_zahlungseingang WHERE Datum >= @Von AND Datum <= @Bis ORDER BY Datum, Nr", _
+                New MySqlParameter("@Von", MySqlDbType.DateTime) With {.Value = Von}, New MySqlParameter("@Bis", MySqlDbType.DateTime) With {.Value = Bis})
         End Function
     End Class
 End Namespace
