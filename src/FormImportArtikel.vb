@@ -56,12 +56,12 @@ Public Class FormImportArtikel
 
             ' Daten lesen
             ' -----------
-            For Each line As String In TextBoxDaten.Text.Split(vbCr)
+            For Each line As String In TextBoxDaten.Text.Split(ControlChars.Cr, ControlChars.Lf)
 
                 Try
-                    ' Splitting on vbCr leaves the LF of each CRLF at the start of the next line,
-                    ' so it is trimmed here. Tab-separated text has to be converted with
-                    ' CheckBoxTabs first.
+                    ' Lines end in CRLF, or in LF as Mono's text box ends typed lines; the empty
+                    ' piece between CR and LF is skipped below as a short line. Tab-separated text
+                    ' has to be converted with CheckBoxTabs first.
                     Dim splits As String() = line.TrimStart(ControlChars.Lf).Split(";")
 
                     ' Lines with six or fewer fields, such as blank trailing lines, are skipped

@@ -57,9 +57,8 @@ Public Class FormImportKunden
             Dim errcount As Int16 = 0
 
 
-            ' Only CRLF separates records, so text with bare LF line breaks reads as one long
-            ' line.
-            For Each Line In TextBoxDaten.Text.Split(New String() {vbCrLf}, StringSplitOptions.None)
+            ' CRLF separates records, or LF as Mono's text box ends typed lines.
+            For Each Line In TextBoxDaten.Text.Split(New String() {vbCrLf, vbLf}, StringSplitOptions.None)
                 Try
                     Dim spt() = Line.Split(";")
                     ' Lines with 7 to 13 fields pass this check but fail on a missing index below,

@@ -25,8 +25,9 @@ Namespace IntraSell_Net_ImpEx.Tests
                  End Sub)
         End Sub
 
+        ''' <summary>The lines as typed into the text box under Mono, each ended by LF.</summary>
         Private Shared Function Liste(ParamArray zeilen() As String) As String
-            Return String.Join(vbCrLf, zeilen)
+            Return String.Join(vbLf, zeilen)
         End Function
 
         ''' <summary>The grid's rows, each as its cells' values joined by ";".</summary>
@@ -129,7 +130,7 @@ Namespace IntraSell_Net_ImpEx.Tests
             ImFenster(Of FormImportArtikel)(Function(m) m.ButtonArtikel,
                 Sub(f)
                     f.ButtonExport.PerformClick()
-                    Assert.Equal(Liste("ExterneNummer;Barcode;Bezeichnung;Preis_Zustellung;Preis_Brutto;MWST;Kategorie;Beschreibung;Modifikationen",
+                    Assert.Equal(String.Join(vbCrLf, "ExterneNummer;Barcode;Bezeichnung;Preis_Zustellung;Preis_Brutto;MWST;Kategorie;Beschreibung;Modifikationen",
                                        "AKE-1;5001;Funghi;8,50;10,20;10,00;Pizza;mit Pilzen;", $"{artNr};5002;Wasser;1,00;1,20;20,00;;;", ""), f.TextBoxDaten.Text)
                     f.ButtonDatenLesen.PerformClick()
                     Assert.Equal({"AKE-1;5001;Funghi;8,50;10,20;10;Pizza;mit Pilzen;", $"{artNr};5002;Wasser;1,00;1,20;20;;;"}, Zeilen(f.DataGridView1))
@@ -211,7 +212,7 @@ Namespace IntraSell_Net_ImpEx.Tests
                     text = f.TextBoxDaten.Text
                     Assert.Equal(3, Zeilen(f.DataGridView1).Length)
                 End Sub)
-            Assert.Equal(Liste(If(google, "ID,Name,Given Name,Company,Address,ZIP,City,Phone 1 - Value,Phone 2 - Value,E-mail 1 - Value,UID",
+            Assert.Equal(String.Join(vbCrLf, If(google, "ID,Name,Given Name,Company,Address,ZIP,City,Phone 1 - Value,Phone 2 - Value,E-mail 1 - Value,UID",
                                   "IDNR;Name;Vorname;Firma;Adresse;Land;PLZ;Ort;Tel;Mobil;Email;UID;Kundengruppe;Preisliste;"),
                                String.Join(t, id("Adler"), "Adler", "Eva", "", "Gasse 1", 40, "1010", "Wien", "01 1", "0660 1", "eva@adler.at", "", "Händler", "VK2", ""),
                                String.Join(t, id("Moser"), "Moser", "Franz", "", "Platz 5", 43, "4020", "Linz", "", "", "", "", "-", "", ""), ""), text)
