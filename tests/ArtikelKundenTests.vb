@@ -11,12 +11,10 @@ Namespace IntraSell_Net_ImpEx.Tests
         ''' <summary>
         ''' Opens the form with the main window's button, runs the steps on it and closes it again.
         ''' </summary>
-        Private Shared Sub ImFenster(Of T As Form)(knopf As Func(Of AbstractMenuForm, Button), schritte As Action(Of T))
-            StartProgram()
+        Private Shared Sub ImFenster(Of T As Form)(recht As String, knopf As Func(Of AbstractMenuForm, Button), schritte As Action(Of T))
+            Dim f = OpenFromMenu(Of T)(recht, knopf)
             Messages.Clear()
             OnUi(Sub()
-                     knopf(My.MyProject.Forms.AbstractMenuForm).PerformClick()
-                     Dim f = Application.OpenForms.OfType(Of T)().Single()
                      Try
                          schritte(f)
                      Finally
@@ -45,7 +43,7 @@ Namespace IntraSell_Net_ImpEx.Tests
 
         <Fact>
         Public Sub J2_ArtikelTextMitTabsWirdInsGridGelesen()
-            ImFenster(Of FormImportArtikel)(Function(m) m.ButtonArtikel,
+            ImFenster(Of FormImportArtikel)("Artikel", Function(m) m.ButtonArtikel,
                 Sub(f)
                     f.TextBoxDaten.Text = Liste(String.Join(vbTab, "A1", "9001", "Margherita", "€ 12.50", "13,90", "20.00 %", "Pizza", "Tomate", "groß"), "")
                     f.CheckBoxTabs.Checked = True
@@ -57,7 +55,7 @@ Namespace IntraSell_Net_ImpEx.Tests
 
         <Fact>
         Public Sub ArtikelLesenUeberspringtKopfKurzeUndPreisloseZeilen()
-            ImFenster(Of FormImportArtikel)(Function(m) m.ButtonArtikel,
+            ImFenster(Of FormImportArtikel)("Artikel", Function(m) m.ButtonArtikel,
                 Sub(f)
                     f.TextBoxDaten.Text = Liste("ExterneNummer;Barcode;Bezeichnung;Preis_Zustellung;Preis_Brutto;MWST;Kategorie;Beschreibung;Modifikationen",
                                                 "", "A9;9;kurz;1;2;20", "A8;8;ohne Preis;auf Anfrage;2;20;Pizza;", "A7;7;Calzone;9.90;11.90;10;Pizza;gefüllt")
@@ -69,7 +67,7 @@ Namespace IntraSell_Net_ImpEx.Tests
 
         <Fact>
         Public Sub DoppelterBarcodeBeendetDasLesenNurOhneHakenIgnorieren()
-            ImFenster(Of FormImportArtikel)(Function(m) m.ButtonArtikel,
+            ImFenster(Of FormImportArtikel)("Artikel", Function(m) m.ButtonArtikel,
                 Sub(f)
                     f.TextBoxDaten.Text = Liste("B1;7000;Cola;2;2,4;20;Getränke;;", "B2;7000;Cola light;2;2,4;20;Getränke;;", "B3;7001;Fanta;2;2,4;20;Getränke;;")
                     f.CheckBoxIgnoreDoubleBC.Checked = False
@@ -86,7 +84,7 @@ Namespace IntraSell_Net_ImpEx.Tests
         <Fact>
         Public Sub J3_ArtikelImportSpeichertJedeZeileUndZaehltFehler()
             Exec("DELETE FROM grArtikel WHERE ExterneNummer LIKE 'AKT-%'")
-            ImFenster(Of FormImportArtikel)(Function(m) m.ButtonArtikel,
+            ImFenster(Of FormImportArtikel)("Artikel", Function(m) m.ButtonArtikel,
                 Sub(f)
                     f.ButtonDatenImportieren.PerformClick()
                     f.TextBoxDaten.Text = Liste("AKT-1;4001;Salami;9,50;11,40;10;Pizza Test;scharf;",
@@ -107,7 +105,7 @@ Namespace IntraSell_Net_ImpEx.Tests
             Exec("DELETE FROM grArtikel WHERE ExterneNummer = 'AKU-1'")
             Exec("INSERT INTO grArtikel (Quelle, ExterneNummer, Bezeichnung, PreisBrutto) VALUES ('Liste', 'AKU-1', 'Alt', 5)")
             Dim artikel = "SELECT CONCAT_WS('|', Bezeichnung, PreisBrutto) FROM grArtikel WHERE ExterneNummer = 'AKU-1'"
-            ImFenster(Of FormImportArtikel)(Function(m) m.ButtonArtikel,
+            ImFenster(Of FormImportArtikel)("Artikel", Function(m) m.ButtonArtikel,
                 Sub(f)
                     f.TextBoxDaten.Text = "AKU-1;6001;Neu;6;7;20;Pizza;;"
                     f.ButtonDatenLesen.PerformClick()
@@ -127,7 +125,7 @@ Namespace IntraSell_Net_ImpEx.Tests
                  "SELECT ArtKatNr, 'Funghi', '5001', 8.5, 10.2, 10, 'mit Pilzen', 'Liste', 'AKE-1' FROM `grArtikel-Kategorien` WHERE Name = 'Pizza'")
             Exec("INSERT INTO grArtikel (Bezeichnung, Barcode, PreisZustellung, PreisBrutto, MWST) VALUES ('Wasser', '5002', 1, 1.2, 20)")
             Dim artNr = Scalar("SELECT ArtNr FROM grArtikel WHERE Bezeichnung = 'Wasser'")
-            ImFenster(Of FormImportArtikel)(Function(m) m.ButtonArtikel,
+            ImFenster(Of FormImportArtikel)("Artikel", Function(m) m.ButtonArtikel,
                 Sub(f)
                     f.ButtonExport.PerformClick()
                     Assert.Equal(String.Join(vbCrLf, "ExterneNummer;Barcode;Bezeichnung;Preis_Zustellung;Preis_Brutto;MWST;Kategorie;Beschreibung;Modifikationen",
@@ -140,7 +138,7 @@ Namespace IntraSell_Net_ImpEx.Tests
 
         <Fact>
         Public Sub J5_KundenTextWirdInsGridGelesen()
-            ImFenster(Of FormImportKunden)(Function(m) m.ButtonKunden,
+            ImFenster(Of FormImportKunden)("Kunden", Function(m) m.ButtonKunden,
                 Sub(f)
                     f.TextBoxDaten.Text = Liste("IDNR;Name;Vorname;Firma;Adresse;Land;PLZ;Ort;Tel;Mobil;Email;UID;Kundengruppe;Preisliste;",
                                                 "K1;Muster;Max;Muster GmbH;Hauptstr. 1;40;1010;Wien;01 234;0664 1;max@muster.at;ATU1;Händler;VK2;", "x;y", "")
@@ -152,7 +150,7 @@ Namespace IntraSell_Net_ImpEx.Tests
 
         <Fact>
         Public Sub KundenZeileMitZuWenigFeldernIstEinFehler()
-            ImFenster(Of FormImportKunden)(Function(m) m.ButtonKunden,
+            ImFenster(Of FormImportKunden)("Kunden", Function(m) m.ButtonKunden,
                 Sub(f)
                     f.TextBoxDaten.Text = Liste("KF-1;Adam;Udo;;Gasse 1;40;1010;Wien;;;;;Privat;VK1;", "KF-2;Bad;Zeile;;Gasse 2;40;1010;Wien",
                                                 "KF-3;Chef;Ida;;Gasse 3;40;1010;Wien;;;;;Privat;VK1;")
@@ -172,7 +170,7 @@ Namespace IntraSell_Net_ImpEx.Tests
         <Fact>
         Public Sub J6_KundenImportSpeichertAdresseUndEinstellungen_LandSonst43()
             Exec("DELETE s, a FROM ofAdressen a LEFT JOIN `ofAdressen-Settings` s USING (IDNR) WHERE a.ExterneID LIKE 'KIT-%'")
-            ImFenster(Of FormImportKunden)(Function(m) m.ButtonKunden,
+            ImFenster(Of FormImportKunden)("Kunden", Function(m) m.ButtonKunden,
                 Sub(f)
                     f.ButtonDatenImportieren.PerformClick()
                     f.TextBoxDaten.Text = Liste("KIT-1;Berger;Anna;;Ring 2;49;80331;München;089 1;;anna@berger.de;;Privat;VK1;",
@@ -206,7 +204,7 @@ Namespace IntraSell_Net_ImpEx.Tests
             Dim t = If(google, ",", ";")
             File.Delete(datei)
             Dim text As String = Nothing
-            ImFenster(Of FormImportKunden)(Function(m) m.ButtonKunden,
+            ImFenster(Of FormImportKunden)("Kunden", Function(m) m.ButtonKunden,
                 Sub(f)
                     If google Then f.ButtonGooglecontacts.PerformClick() Else f.ButtonExport.PerformClick()
                     text = f.TextBoxDaten.Text

@@ -9,15 +9,8 @@ Namespace IntraSell_Net_ImpEx.Tests
         ''' </summary>
         Private Function OeffneBMD() As FormBMD
             StartProgram()
-            Exec("INSERT IGNORE INTO `ofMitarbeiter-Rechte` VALUES (1, 'Buchhaltung')")
             Exec("INSERT IGNORE INTO mandant (IDNR, Firma) VALUES (1, 'BMD Eins'), (2, 'BMD Zwei'), (3, 'BMD Drei')")
-            Return OnUi(Function()
-                            Dim f = My.MyProject.Forms.FormBMD
-                            Dim menu = My.MyProject.Forms.AbstractMenuForm
-                            menu.Activate()
-                            menu.ButtonBMD.PerformClick()
-                            Return f
-                        End Function)
+            Return OpenFromMenu(Of FormBMD)("Buchhaltung", Function(m) m.ButtonBMD)
         End Function
 
         ''' <summary>Types into the boxes and picks the unit as a user does; leaving the boxes hands them to their bindings.</summary>

@@ -8,14 +8,7 @@ Namespace IntraSell_Net_ImpEx.Tests
 
         ''' <summary>Opens FormGLS from the main window's button, as a user with the right "Lager".</summary>
         Private Function OeffneGLS() As FormGLS
-            StartProgram()
-            Exec("INSERT IGNORE INTO `ofMitarbeiter-Rechte` VALUES (1, 'Lager')")
-            Return OnUi(Function()
-                            Dim menu = My.MyProject.Forms.AbstractMenuForm
-                            menu.Activate()
-                            menu.ButtonGLS.PerformClick()
-                            Return My.MyProject.Forms.FormGLS
-                        End Function)
+            Return OpenFromMenu(Of FormGLS)("Lager", Function(m) m.ButtonGLS)
         End Function
 
         ''' <summary>The preview's rows of this test's orders: order number and Name1.</summary>

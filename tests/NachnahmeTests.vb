@@ -40,15 +40,7 @@ Namespace IntraSell_Net_ImpEx.Tests
         ''' Opens the payment entry from the main window's button, as a user with the right does.
         ''' </summary>
         Private Shared Function Oeffnen() As FormNachnahme
-            StartProgram()
-            Exec("INSERT IGNORE INTO `ofMitarbeiter-Rechte` VALUES (1, 'Buchhaltung')")
-            Return OnUi(Function()
-                            Dim f = My.MyProject.Forms.FormNachnahme
-                            Dim menu = My.MyProject.Forms.AbstractMenuForm
-                            menu.Activate()
-                            menu.ButtonNN.PerformClick()
-                            Return f
-                        End Function)
+            Return OpenFromMenu(Of FormNachnahme)("Buchhaltung", Function(m) m.ButtonNN)
         End Function
 
         ''' <summary>The single row of the query, its values joined by "|".</summary>

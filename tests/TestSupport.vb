@@ -89,6 +89,20 @@ Namespace IntraSell_Net_ImpEx.Tests
             OnUi(Sub() My.MyProject.Forms.AbstractMenuForm.Activate())
         End Sub
 
+        ''' <summary>
+        ''' Opens a form with the main window's button, as the signed-in employee with the right does, and returns it.
+        ''' </summary>
+        Public Function OpenFromMenu(Of T As Form)(recht As String, knopf As Func(Of AbstractMenuForm, Button)) As T
+            StartProgram()
+            Exec("INSERT IGNORE INTO `ofMitarbeiter-Rechte` VALUES (1, @p0)", recht)
+            Return OnUi(Function()
+                            Dim menu = My.MyProject.Forms.AbstractMenuForm
+                            menu.Activate()
+                            knopf(menu).PerformClick()
+                            Return Application.OpenForms.OfType(Of T)().Single()
+                        End Function)
+        End Function
+
         Private Function Befehl(sql As String, values() As Object) As MySqlCommand
             Dim c As New MySqlCommand(sql, New MySqlConnection(IntraSell_DLL.FunctionsDB.GetConnString()))
             For i = 0 To values.Length - 1
