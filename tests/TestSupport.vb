@@ -78,15 +78,24 @@ Namespace IntraSell_Net_ImpEx.Tests
         End Function
 
         ''' <summary>
-        ''' Opens the main window as the program's start does, once a run, with every right granted to the signed-in
-        ''' employee, so that each button shows.
+        ''' Opens the main window as the program's start does, once a run and before a test's first SQL (its load
+        ''' creates the tables), with every right granted to the signed-in employee, so that each button shows.
         ''' </summary>
         Public Sub StartProgram()
             If programGestartet Then Return
             programGestartet = True
             OnUi(Sub() My.MyProject.Forms.AbstractMenuForm.Show())
             Exec("INSERT IGNORE INTO `ofMitarbeiter-Rechte` VALUES (1,'Artikel'),(1,'Kunden'),(1,'Buchhaltung'),(1,'Lager'),(1,'Administrator')")
-            OnUi(Sub() My.MyProject.Forms.AbstractMenuForm.Activate())
+            Aktiviere()
+        End Sub
+
+        ''' <summary>
+        ''' Raises the main window's Activated, on which it re-reads the rights, as the window manager does when the
+        ''' window is activated. Mono's Activate() raises nothing for a window that is active already.
+        ''' </summary>
+        Private Sub Aktiviere()
+            OnUi(Sub() GetType(Form).GetMethod("OnActivated", BindingFlags.Instance Or BindingFlags.NonPublic).
+                     Invoke(My.MyProject.Forms.AbstractMenuForm, {EventArgs.Empty}))
         End Sub
 
         ''' <summary>
@@ -95,15 +104,15 @@ Namespace IntraSell_Net_ImpEx.Tests
         Public Function OpenFromMenu(Of T As Form)(recht As String, knopf As Func(Of AbstractMenuForm, Button)) As T
             StartProgram()
             Exec("INSERT IGNORE INTO `ofMitarbeiter-Rechte` VALUES (1, @p0)", recht)
+            Aktiviere()
             Return OnUi(Function()
-                            Dim menu = My.MyProject.Forms.AbstractMenuForm
-                            menu.Activate()
-                            knopf(menu).PerformClick()
+                            knopf(My.MyProject.Forms.AbstractMenuForm).PerformClick()
                             Return Application.OpenForms.OfType(Of T)().Single()
                         End Function)
         End Function
 
         Private Function Befehl(sql As String, values() As Object) As MySqlCommand
+            StartProgram()
             Dim c As New MySqlCommand(sql, New MySqlConnection(IntraSell_DLL.FunctionsDB.GetConnString()))
             For i = 0 To values.Length - 1
                 c.Parameters.AddWithValue("p" & i, values(i))
