@@ -34,7 +34,7 @@ Namespace IntraSell_Net_ImpEx.Tests
             Exec("REPLACE INTO grLand (IDNR, Name, IsoCode2) VALUES (97001, 'Xaland', 'XA'), (97002, 'Xbland', 'XB')")
             Exec("REPLACE INTO ofAdressen (IDNR, Name, Vorname, Firma, Adresse, Land, PLZ, Ort, Tel, Fax, Email, UID) VALUES " &
                  "(97001, 'Muster', 'Max', NULL, 'Weg 1', 97001, '1010', 'Wien', '01 1', NULL, 'm@x.at', 'ATU1'), " &
-                 "(97002, 'Koch', 'Karl', 'Koch GmbH', 'Gasse 2', 97002, '8010', 'Graz', NULL, '03 2', NULL, NULL), " &
+                 "(97002, 'Koch', 'Karl', 'Koch GmbH', 'Grüngasse 2', 97002, '8010', 'Graz', NULL, '03 2', NULL, NULL), " &
                  "(97003, 'Alt', 'Anna', NULL, 'Platz 3', 97001, '4020', 'Linz', NULL, NULL, NULL, NULL)")
             Exec("REPLACE INTO `ofAdressen-Settings` (IDNR, Kundengruppe) VALUES (97001, 'BMDTest1'), (97002, 'BMDTest2'), (97003, 'BMDTest1')")
             Exec("DELETE FROM impexbmd_kundengruppenkonten WHERE Kundengruppe LIKE 'BMDTest%'")
@@ -94,7 +94,7 @@ Namespace IntraSell_Net_ImpEx.Tests
                 Dim z = Zeilen(datei)
                 Assert.Equal("Konto;MATCHCODE;Kundenname;Strasse;Land;PLZ;Ort;Tel;Fax;Email;uidnr;Kontenart", z(0))
                 ' One line a customer, however many invoices; 97003's only invoice is older.
-                Assert.Equal({"97001;Muster;Max Muster;Weg 1;XA;1010;Wien;01 1;;m@x.at;ATU1;D", "97002;Koch;Koch GmbH;Gasse 2;XB;8010;Graz;;03 2;;;D"},
+                Assert.Equal({"97001;Muster;Max Muster;Weg 1;XA;1010;Wien;01 1;;m@x.at;ATU1;D", "97002;Koch;Koch GmbH;Grüngasse 2;XB;8010;Graz;;03 2;;;D"},
                              z.Where(Function(l) l.StartsWith("9700")))
             Finally
                 OnUi(Sub() f.Close())

@@ -200,9 +200,9 @@ Namespace IntraSell_Net_ImpEx.Tests
 
         <Fact>
         Public Sub J18_BMDExportSchreibtNeueEingaengeUndMarktSie()
-            Vorbereiten("T18")
+            Vorbereiten("T18 Österreich")
             Exec("INSERT INTO addin_kreditkarte_nachnameerf_eingang (AuszugsGruppe, Auszugsdatum, KundNr, AuftragNr, NNBetrag, Exportiert) VALUES " &
-                 "('T18', '2021-05-03', 990001, 20299531, 10.5, 0), ('T18', '2021-05-03', 990001, 20299532, 4, NULL), ('T18', '2021-05-03', 990001, 20299533, 7, -1)")
+                 "('T18 Österreich', '2021-05-03', 990001, 20299531, 10.5, 0), ('T18', '2021-05-03', 990001, 20299532, 4, NULL), ('T18', '2021-05-03', 990001, 20299533, 7, -1)")
             Dim pfad = Datei()
             Dim f = Oeffnen()
             Try
@@ -212,6 +212,7 @@ Namespace IntraSell_Net_ImpEx.Tests
                 Assert.Contains("20299531", zeilen(1))
                 Assert.Contains("10,50", zeilen(1))
                 Assert.Contains("03.05.2021", zeilen(1))
+                Assert.Contains("T18 Österreich", zeilen(1))
                 Assert.Contains("20299532", zeilen(2))
                 Assert.Equal(0L, Scalar("SELECT COUNT(*) FROM addin_kreditkarte_nachnameerf_eingang WHERE Exportiert = 0 OR Exportiert IS NULL"))
                 Assert.Equal($"Fertig! Die Datei {pfad} wurde erstellt!", Messages.Single())
