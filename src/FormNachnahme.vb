@@ -66,6 +66,7 @@ ORDER BY AuszugsGruppe
         Try
             call SaveSettings()
             Addin_kreditkarte_nachnameerf_eingangTableAdapter.Update(DsNachnahme.addin_kreditkarte_nachnameerf_eingang)
+            Call DataGridView_NachnameErf_Eingang_DataBindingComplete(DataGridView_NachnameErf_Eingang, Nothing)
 
         Catch ex As Exception
             HandleAppError(ex)
@@ -86,6 +87,7 @@ ORDER BY AuszugsGruppe
                 Addin_kreditkarte_nachnameErf_CheckTableAdapter.Fill(DsNachnahme.addin_kreditkarte_nachnameErf_Check, Today.AddMonths(-1 * monate))
             End If
             Addin_kreditkarte_nachnameerf_eingangTableAdapter.Fill(DsNachnahme.addin_kreditkarte_nachnameerf_eingang, AuszugsGruppe.Text)
+            Call DataGridView_NachnameErf_Eingang_DataBindingComplete(DataGridView_NachnameErf_Eingang, Nothing)
 
 
         Catch ex As Exception
@@ -457,6 +459,7 @@ ORDER BY AuszugsGruppe
 
             Call ZahlungErfassen()
             Addin_kreditkarte_nachnameerf_eingangTableAdapter.Fill(DsNachnahme.addin_kreditkarte_nachnameerf_eingang, AuszugsGruppe.Text)
+            Call DataGridView_NachnameErf_Eingang_DataBindingComplete(DataGridView_NachnameErf_Eingang, Nothing)
 
         Catch ex As Exception
             HandleAppError(ex)

@@ -126,6 +126,7 @@ Namespace IntraSell_Net_ImpEx.Tests
                          f.ButtonOK.PerformClick()
                          Assert.False(f.ButtonOK.Enabled)
                          Assert.Equal(1, f.DsNachnahme.Tables("addin_kreditkarte_nachnameerf_eingang").Rows.Count)
+                         Assert.Equal("€ 50,00", f.TextBoxTotal.Text)
                      End Sub)
                 Assert.Empty(Messages)
                 Assert.Equal($"T16|{Heute}|990001|20299511|50,00|False", Zeile("SELECT AuszugsGruppe, Auszugsdatum, KundNr, AuftragNr, NNBetrag, Exportiert FROM addin_kreditkarte_nachnameerf_eingang"))
@@ -172,6 +173,7 @@ Namespace IntraSell_Net_ImpEx.Tests
                          grid.EditingControl.Text = "12,50"
                          grid.CurrentCell = grid.Rows(1).Cells(5)
                          f.BindingNavigatorSaveItem.PerformClick()
+                         Assert.Equal("€ 32,50", f.TextBoxTotal.Text)
                      End Sub)
                 Assert.Equal({"12,50", "20,00"}, Query("SELECT NNBetrag FROM addin_kreditkarte_nachnameerf_eingang ORDER BY Nr").Rows.Cast(Of DataRow).Select(Function(r) CStr(r(0))))
             Finally
@@ -309,6 +311,7 @@ Namespace IntraSell_Net_ImpEx.Tests
                 OnUi(Sub() z.ZahlungenZuordnenToolStripMenuItem.PerformClick())
                 Assert.Equal("Es wurden 1 Datensätze zugeordnet!", Messages.Last())
                 Assert.Equal("77,00", Zeile("SELECT Betrag FROM addin_zahlungseingang WHERE ZahlungZugeordnet"))
+                Assert.Equal("€ 77,00", OnUi(Function() My.MyProject.Forms.FormNachnahme.TextBoxTotal.Text))
                 Assert.Equal("T20|990001|20299551|77,00", Zeile("SELECT AuszugsGruppe, KundNr, AuftragNr, NNBetrag FROM addin_kreditkarte_nachnameerf_eingang"))
                 Assert.Equal(2L, Scalar("SELECT COUNT(*) FROM buchVorgang WHERE Nummer IN (20299051, 20299551) AND bezahlt"))
                 Assert.Equal("20299551|77,00|Paypal", Zeile("SELECT Nummer, Betrag, Konto FROM buchZahlungen WHERE Nummer BETWEEN 20299000 AND 20299999"))
