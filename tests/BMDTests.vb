@@ -8,7 +8,6 @@ Namespace IntraSell_Net_ImpEx.Tests
         ''' Opens FormBMD from the main window's button, as a user with the right "Buchhaltung".
         ''' </summary>
         Private Function OeffneBMD() As FormBMD
-            StartProgram()
             Exec("INSERT IGNORE INTO mandant (IDNR, Firma) VALUES (1, 'BMD Eins'), (2, 'BMD Zwei'), (3, 'BMD Drei')")
             Return OpenFromMenu(Of FormBMD)("Buchhaltung", Function(m) m.ButtonBMD)
         End Function

@@ -22,14 +22,7 @@ Namespace IntraSell_Net_ImpEx.Tests
             Exec("REPLACE INTO buchAuftrag (Nummer, KundNr) VALUES (91001, 91003)")
             Exec("REPLACE INTO buchAngebot (Nummer, KundNr) VALUES (91001, 91002)")
             Dim vorher = Tabellen("ofadressen\_backup\_%")
-            StartProgram()
-            Exec("INSERT IGNORE INTO `ofMitarbeiter-Rechte` VALUES (1, 'Administrator')")
-            Dim f = OnUi(Function()
-                             Dim menu = My.MyProject.Forms.AbstractMenuForm
-                             menu.Activate()
-                             menu.ButtonReinigen.PerformClick()
-                             Return My.MyProject.Forms.FormDatenBereinigen
-                         End Function)
+            Dim f = OpenFromMenu(Of FormDatenBereinigen)("Administrator", Function(m) m.ButtonReinigen)
             Try
                 OnUi(Sub() f.ButtonPruefen.PerformClick())
                 Assert.True(CInt(OnUi(Function() f.LabelAnzahl.Text)) >= 2)
@@ -71,7 +64,6 @@ Namespace IntraSell_Net_ImpEx.Tests
             Exec("INSERT INTO `grArtikel-Lagerbestand` (ArtNr, Bestand) VALUES (@p0, 5)", nr(1))
             Exec("INSERT INTO `grArtikel-Lagerbewegung` (ArtNr, Menge) VALUES (@p0, 1)", nr(2))
             Dim vorher = Tabellen("grartikel\_backup\_%")
-            StartProgram()
             Dim f = OnUi(Function()
                              My.MyProject.Forms.FormArtikelDatenBereinigen.Show()
                              Return My.MyProject.Forms.FormArtikelDatenBereinigen

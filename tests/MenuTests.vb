@@ -4,7 +4,6 @@ Namespace IntraSell_Net_ImpEx.Tests
 
         <Fact>
         Public Sub HauptfensterRuestetDatenbankAufUndZeigtNurErlaubteJobs()
-            StartProgram()
             Exec("DROP TABLE `grArtikel-Lagerbewegung`")
             Exec("DELETE FROM `ofMitarbeiter-Rechte` WHERE MitarbeiterID = 1 AND Recht <> 'Artikel'")
             OnUi(Sub()

@@ -81,7 +81,7 @@ Namespace IntraSell_Net_ImpEx.Tests
         ''' Opens the main window as the program's start does, once a run and before a test's first SQL (its load
         ''' creates the tables), with every right granted to the signed-in employee, so that each button shows.
         ''' </summary>
-        Public Sub StartProgram()
+        Private Sub StartProgram()
             If programGestartet Then Return
             programGestartet = True
             OnUi(Sub() My.MyProject.Forms.AbstractMenuForm.Show())
@@ -102,7 +102,6 @@ Namespace IntraSell_Net_ImpEx.Tests
         ''' Opens a form with the main window's button, as the signed-in employee with the right does, and returns it.
         ''' </summary>
         Public Function OpenFromMenu(Of T As Form)(recht As String, knopf As Func(Of AbstractMenuForm, Button)) As T
-            StartProgram()
             Exec("INSERT IGNORE INTO `ofMitarbeiter-Rechte` VALUES (1, @p0)", recht)
             Aktiviere()
             Return OnUi(Function()
