@@ -28,17 +28,18 @@ ORDER BY COUNT(*) desc"
 
     ''' <summary>
     ''' The -2 also drops the character just before the marker. For example, in "Margherita (groß)"
-    ''' the '(' is at 12, so LEFT(…,10) keeps "Margherita" and Spezifikation gets "(groß)".
+    ''' the '(' is at 12, so LEFT(…,10) keeps "Margherita" and Spezifikation gets "(groß)", put
+    ''' before the Spezifikation that the row already has.
     ''' </summary>
     Dim sql_update1 = "UPDATE `buchvorgang-artikel`
 SET 
-spezifikation = SUBSTRING(bezeichnung,  POSITION('Wunsch' in bezeichnung) ),
+spezifikation = CONCAT_WS(' ', SUBSTRING(bezeichnung,  POSITION('Wunsch' in bezeichnung) ), spezifikation),
 bezeichnung = LEFT(bezeichnung,  POSITION('Wunsch' in bezeichnung)-2 )
 WHERE POSITION('Wunsch' in bezeichnung) > 0;"
 
     Dim sql_update2 = "UPDATE `buchvorgang-artikel`
 SET 
-spezifikation = SUBSTRING(bezeichnung,  POSITION('(' in bezeichnung) ),
+spezifikation = CONCAT_WS(' ', SUBSTRING(bezeichnung,  POSITION('(' in bezeichnung) ), spezifikation),
 bezeichnung = LEFT(bezeichnung,  POSITION('(' in bezeichnung)-2 )
 WHERE POSITION('(' in bezeichnung) > 0;"
 
@@ -77,7 +78,7 @@ SET ArtKatNr = (SELECT artkatnr FROM  `grartikel-kategorien` WHERE NAME LIKE 'Pi
     Public Sub Pruefe()
         Dim liste = ModuleCSV.QueryToCSV(sql_check)
         Dim anz = FunctionsVars.FirstRow(sql2_check)
-        If IsDBNull(anz) Then
+        If anz = 0 Then
             LabelAnzahl.Text = "ALLES OK!"
         Else
             LabelAnzahl.Text = anz
@@ -100,7 +101,7 @@ SET ArtKatNr = (SELECT artkatnr FROM  `grartikel-kategorien` WHERE NAME LIKE 'Pi
     End Sub
 
     Private Sub ButtonArtikelBereinigen_Click(sender As Object, e As EventArgs) Handles ButtonBereinigen.Click
-        Me.Cursor = Cursors.IBeam
+        Me.Cursor = Cursors.WaitCursor
         If CurrentDB.State <> ConnectionState.Open Then CurrentDB.Open()
 
         ' The timestamp gives each run its own backup table.

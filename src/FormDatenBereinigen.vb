@@ -9,7 +9,7 @@ Public Class FormDatenBereinigen
 
     Dim sql_drop = _
     <a>
-DROP TABLE IF EXISTS ofadressentmp;
+DROP TEMPORARY TABLE IF EXISTS ofadressentmp;
                </a>.Value
 
     ''' <summary>
@@ -31,7 +31,7 @@ HAVING COUNT(*) > 1) t;
     ''' </summary>
     Dim sql_create = _
     <a>
-CREATE TABLE ofadressentmp AS 
+CREATE TEMPORARY TABLE ofadressentmp AS 
 SELECT MIN(IDNR) AS IDNR, MAX(IDNR) AS IDNR_DUPL, `NAME`, Adresse, Tel, Mobil , COUNT(*)-1 as Cnt
 FROM ofadressen 
 GROUP BY `NAME`, adresse, tel, mobil
@@ -87,7 +87,7 @@ DELETE FROM ofadressen WHERE idnr IN (SELECT IDNR_DUPL FROM ofadressentmp);
     End Sub
 
     Private Sub ButtonAdressenBereinigen_Click(sender As Object, e As EventArgs) Handles ButtonAdressenBereinigen.Click
-        Me.Cursor = Cursors.IBeam
+        Me.Cursor = Cursors.WaitCursor
         If FunctionsDB.CurrentDB.State <> ConnectionState.Open Then FunctionsDB.CurrentDB.Open()
         ' The table name gets the start time, e.g. ofAdressen_Backup_20200507_143000.
         RunSQL(sql_backup.ToString.Replace("[DATUM]", Format(Now, "yyyyMMdd_HHmmss")))

@@ -39,17 +39,15 @@ Public Class FormImportArtikel
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            ' Wenn doppelte Barcodes ignoriert werden
-            ' ---------------------------------------
-            If CheckBoxIgnoreDoubleBC.Checked Then
-                ' With constraints off, rows that would break a dsArtikelImport constraint are
-                ' added instead of throwing. This form never switches them back on.
-                DsArtikelImport.EnforceConstraints = False
-            End If
-
             ' Vorher leeren
             ' -------------
             DsArtikelImport.Clear()
+
+            ' Wenn doppelte Barcodes ignoriert werden
+            ' ---------------------------------------
+            ' With constraints off, rows that would break a dsArtikelImport constraint are added
+            ' instead of throwing. Unchecked, the box switches them back on.
+            DsArtikelImport.EnforceConstraints = Not CheckBoxIgnoreDoubleBC.Checked
 
             Dim fehler As String = ""
             Dim error_count As Short = 0
@@ -79,7 +77,7 @@ Public Class FormImportArtikel
                             r.Preis_Brutto = ParseCurrency(splits(4))
                             r.MWST = ParseMWST(splits(5))
                             r.Kategorie = splits(6)
-                            r.Beschreibung = splits(7)
+                            r.Beschreibung = If(splits.Length > 7, splits(7), "")
 
                             ' The variant column is optional. When it is missing, the exception is
                             ' swallowed and Modifikationen stays unset.
@@ -206,8 +204,9 @@ Public Class FormImportArtikel
     End Function
 
     Private Function ParseMWST(text As String)
-        ' Example: "20.00 %" becomes "20". "7.50%" keeps its decimals as "7.50".
-        Return text.Replace(".00", "").Replace(" ", "").Replace("%", "").Trim
+        ' Example: "20.00 %" becomes "20". "7.50%" keeps its decimals as "7,50", with the
+        ' decimal comma that the prices get.
+        Return text.Replace(".00", "").Replace(" ", "").Replace("%", "").Replace(".", ",").Trim
     End Function
 
 

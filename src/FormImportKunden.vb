@@ -49,8 +49,8 @@ Public Class FormImportKunden
 
             ' With the checkbox set, constraint violations such as duplicate keys do not throw
             ' when rows are added, so duplicate customers do not stop reading.
-            If CheckBoxIgnoreDoubleBC.Checked Then DsArtikelImport.EnforceConstraints = False
             DsArtikelImport.Clear()
+            DsArtikelImport.EnforceConstraints = Not CheckBoxIgnoreDoubleBC.Checked
 
 
             Dim errstr As String = ""
@@ -306,11 +306,15 @@ Public Class FormImportKunden
                     End Try
 
 
-                    ' Reading a field that is still unset throws here, which drops this customer's
-                    ' CSV line, while the row is still added to the grid below.
+                    ' A field that is still unset is written empty. A value holding the separator or a
+                    ' quote is quoted, its quotes doubled.
                     Try
-                        Dim toCSV As String = kd.ExternalID & Trennzeichen & kd.Nachname & Trennzeichen & kd.Vorname & Trennzeichen & kd.Firma & Trennzeichen & kd.Anschrift & Trennzeichen & kd.Land & Trennzeichen & kd.PLZ & Trennzeichen & kd.Ort & Trennzeichen & kd.Telefon &
-                                      Trennzeichen & kd.Mobil & Trennzeichen & kd.email & Trennzeichen & kd.UID & Trennzeichen & kd.Kundengruppe & Trennzeichen & kd.Preisliste & Trennzeichen
+                        Dim toCSV As String = ""
+                        For Each feld In {"ExternalID", "Nachname", "Vorname", "Firma", "Anschrift", "Land", "PLZ", "Ort", "Telefon", "Mobil", "email", "UID", "Kundengruppe", "Preisliste"}
+                            Dim wert As String = kd(feld).ToString
+                            If wert.Contains(Trennzeichen) Or wert.Contains("""") Then wert = """" & wert.Replace("""", """""") & """"
+                            toCSV &= wert & Trennzeichen
+                        Next
 
 
 

@@ -65,6 +65,8 @@ ORDER BY AuszugsGruppe
     Private Sub GrartikelBindingNavigatorSaveItem_Click(sender As Object, e As EventArgs) Handles ToolStripButtonEdit.Click
         Try
             call SaveSettings()
+            DataGridView_NachnameErf_Eingang.EndEdit()
+            AddinkreditkartenachnameerfeingangBindingSource.EndEdit()
             Addin_kreditkarte_nachnameerf_eingangTableAdapter.Update(DsNachnahme.addin_kreditkarte_nachnameerf_eingang)
             Call DataGridView_NachnameErf_Eingang_DataBindingComplete(DataGridView_NachnameErf_Eingang, Nothing)
 
@@ -446,14 +448,15 @@ ORDER BY AuszugsGruppe
     End Sub
 
     ''' <summary>
-    ''' The controls are filled first because ZahlungErfassen reads all its values from them.
+    ''' The controls are filled first because ZahlungErfassen reads all its values from them. The
+    ''' order number goes first, as its filter fills or clears the other fields.
     ''' </summary>
     Private Sub PayPalZahlungErfasst(AuftragNr As Integer, RechnungNr As Integer, Betrag As Decimal, Datum As DateTime, KundenNr As String, KontoNr As String)
         Try
 
+            txtTeilRechNR.Text = AuftragNr
             KundeNr.Text = KundenNr
             NNBetrag.Text = Betrag
-            txtTeilRechNR.Text = AuftragNr
             RechNr.Text = RechnungNr
             Me.KontoNr.Text = KontoNr
 

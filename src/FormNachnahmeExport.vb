@@ -16,9 +16,9 @@ Public Class FormNachnahmeExport
     End Sub
 
     Private Sub ButtonDateiWaehlen_Click(sender As Object, e As EventArgs) Handles ButtonDateiWaehlen.Click
-        Dim d = New OpenFileDialog
-        d.ShowDialog()
-
-        txtFilenameBuchungen.Text = d.FileName
+        Dim d = New SaveFileDialog
+        If d.ShowDialog() = DialogResult.OK Then
+            txtFilenameBuchungen.Text = d.FileName
+        End If
     End Sub
 End Class

@@ -132,7 +132,7 @@ Public Class FormZahlungseingang
                         If IsNumeric(tokens(3)) Then
 
                             ' With Insert Ignore, MySQL skips rows that collide with an existing
-                            ' key without an error. Anzahl still counts them.
+                            ' key without an error. Anzahl counts only the rows inserted.
                             Dim sqll As String = "Insert Ignore into addin_zahlungseingang (Datum, Kundenname, AuftragNr, Betrag, KontoNr) values (@Datum, @Kundenname, @AuftragNr, @Betrag, @KontoNr ) "
                             Dim sqlCommand As New MySqlCommand(sqll)
                             sqlCommand.Connection = intrasell.MySQLConn()
@@ -146,8 +146,7 @@ Public Class FormZahlungseingang
                             sqlCommand.Parameters.AddWithValue("Betrag", tokens(2).Replace(",", "."))
                             sqlCommand.Parameters.AddWithValue("AuftragNr", CleanAuNummer(tokens(3)))
                             sqlCommand.Parameters.AddWithValue("KontoNr", "Paypal")
-                            RunSQL(sqlCommand)
-                            Anzahl += +1
+                            Anzahl += RunSQL(sqlCommand)
 
 
                         End If
@@ -191,8 +190,7 @@ Public Class FormZahlungseingang
                             sqlCommand.Parameters.AddWithValue("Betrag", tokens(1).Replace(",", "."))
                             sqlCommand.Parameters.AddWithValue("AuftragNr", CleanAuNummer(tokens(2)))
                             sqlCommand.Parameters.AddWithValue("KontoNr", "Kreditkarten")
-                            RunSQL(sqlCommand)
-                            Anzahl += +1
+                            Anzahl += RunSQL(sqlCommand)
 
 
                         End If

@@ -69,7 +69,7 @@ COLLATE='utf8_general_ci'
             Paketnummer = ""
 
             lines = lines + 1
-            Dim tmp = dtGLS(0)
+            Dim tmp = row(0)
             If IsNull(tmp) = 0 Then
                 Dim Werte() = Split(row(0), ";")
                 If Werte.Length > 0 Then
@@ -114,7 +114,7 @@ weiter:
 
     Public Sub AddVorgangEigenschaft(Vorgangtyp As String, VorgangNummer As String, Eigenschaft As String, Wert As String)
 
-        Dim sql = "INSERT INTO buchVorgaengeEigenschaften ( VorgangTyp, Nummer, Name, [Value] ) values (@Vorgangtyp , @VorgangNummer, @Eigenschaft, @Wert)"
+        Dim sql = "INSERT INTO buchVorgaengeEigenschaften ( VorgangTyp, Nummer, Name, `Value` ) values (@Vorgangtyp , @VorgangNummer, @Eigenschaft, @Wert)"
 
         Dim c = New MySqlCommand(sql)
         c.Parameters.AddWithValue("Vorgangtyp", Vorgangtyp)

@@ -186,8 +186,8 @@ Namespace IntraSell_Net_ImpEx.Tests
         End Sub
 
         ''' <summary>
-        ''' J7 (Kunden.csv) and J8 (contacts.csv): a customer without settings row gets the group "-";
-        ''' one without address is shown in the grid but left out of the file.
+        ''' J7 (Kunden.csv) and J8 (contacts.csv): a customer without settings row gets the group "-",
+        ''' one without address an empty field; a value with the separator is quoted.
         ''' </summary>
         <Theory>
         <InlineData(False)>
@@ -196,7 +196,7 @@ Namespace IntraSell_Net_ImpEx.Tests
             Exec("DELETE FROM `ofAdressen-Settings`")
             Exec("DELETE FROM ofAdressen")
             Exec("INSERT INTO ofAdressen (Name, Vorname, Adresse, Land, PLZ, Ort, Tel, Mobil, Email) VALUES " &
-                 "('Adler', 'Eva', 'Gasse 1', 40, '1010', 'Wien', '01 1', '0660 1', 'eva@adler.at'), ('Moser', 'Franz', 'Platz 5', 43, '4020', 'Linz', '', '', ''), " &
+                 "('Adler', 'Eva', 'Gasse 1', 40, '1010', 'Wien', '01 1', '0660 1', 'eva@adler.at'), ('Moser', 'Franz', 'Platz 5, Stiege 2; Tür 3', 43, '4020', 'Linz', '', '', ''), " &
                  "('Zott', 'Karl', NULL, 43, '8010', 'Graz', '', '', '')")
             Exec("INSERT INTO `ofAdressen-Settings` (IDNR, Kundengruppe, Preisliste) SELECT IDNR, 'Händler', 'VK2' FROM ofAdressen WHERE Name = 'Adler'")
             Dim id = Function(name As String) Scalar("SELECT IDNR FROM ofAdressen WHERE Name = @p0", name)
@@ -213,7 +213,8 @@ Namespace IntraSell_Net_ImpEx.Tests
             Assert.Equal(String.Join(vbCrLf, If(google, "ID,Name,Given Name,Company,Address,ZIP,City,Phone 1 - Value,Phone 2 - Value,E-mail 1 - Value,UID",
                                   "IDNR;Name;Vorname;Firma;Adresse;Land;PLZ;Ort;Tel;Mobil;Email;UID;Kundengruppe;Preisliste;"),
                                String.Join(t, id("Adler"), "Adler", "Eva", "", "Gasse 1", 40, "1010", "Wien", "01 1", "0660 1", "eva@adler.at", "", "Händler", "VK2", ""),
-                               String.Join(t, id("Moser"), "Moser", "Franz", "", "Platz 5", 43, "4020", "Linz", "", "", "", "", "-", "", ""), ""), text)
+                               String.Join(t, id("Moser"), "Moser", "Franz", "", """Platz 5, Stiege 2; Tür 3""", 43, "4020", "Linz", "", "", "", "", "-", "", ""),
+                               String.Join(t, id("Zott"), "Zott", "Karl", "", "", 43, "8010", "Graz", "", "", "", "", "-", "", ""), ""), text)
             Assert.Equal(text, File.ReadAllText(datei))
             Assert.Equal({$"Datei {datei} wurde erfolgreich erstellt!"}, Messages)
         End Sub

@@ -60,7 +60,7 @@ Namespace IntraSell_Net_ImpEx.Tests
                 Exec("INSERT INTO grArtikel (ArtKatNr, Bezeichnung) VALUES (@p0, 'Testpizza Bereinigen (groß)')", nichtBekannt)
                 nr.Add(CInt(Scalar("SELECT MAX(ArtNr) FROM grArtikel")))
             Next
-            Exec("INSERT INTO `buchVorgang-Artikel` (VorgangTyp, Nummer, ArtNr, Bezeichnung) VALUES ('AR', 92001, @p0, 'Testpizza Bereinigen Wunsch: scharf')", nr(2))
+            Exec("INSERT INTO `buchVorgang-Artikel` (VorgangTyp, Nummer, ArtNr, Bezeichnung) VALUES ('AR', 92001, @p0, 'Testpizza Bereinigen (groß) Wunsch: scharf')", nr(2))
             Exec("INSERT INTO `grArtikel-Lagerbestand` (ArtNr, Bestand) VALUES (@p0, 5)", nr(1))
             Exec("INSERT INTO `grArtikel-Lagerbewegung` (ArtNr, Menge) VALUES (@p0, 1)", nr(2))
             Dim vorher = Tabellen("grartikel\_backup\_%")
@@ -75,10 +75,10 @@ Namespace IntraSell_Net_ImpEx.Tests
                 Assert.Contains("Move ArtNr " & nr(2) & " to " & nr(0), log)
                 Assert.Contains("Move ArtNr " & nr(1) & " to " & nr(0), log)
                 Assert.Contains("Fertig!", log)
-                Assert.Equal("0", OnUi(Function() f.LabelAnzahl.Text))
+                Assert.Equal("ALLES OK!", OnUi(Function() f.LabelAnzahl.Text))
                 Assert.Equal({nr(0) & " " & pizza & " Testpizza Bereinigen"},
                              Werte("SELECT ArtNr, ArtKatNr, Bezeichnung FROM grArtikel WHERE ArtNr IN (@p0, @p1, @p2)", nr(0), nr(1), nr(2)))
-                Assert.Equal({nr(0) & " Testpizza Bereinigen Wunsch: scharf"},
+                Assert.Equal({nr(0) & " Testpizza Bereinigen (groß) Wunsch: scharf"},
                              Werte("SELECT ArtNr, Bezeichnung, Spezifikation FROM `buchVorgang-Artikel` WHERE Nummer = 92001"))
                 Assert.Equal({nr(0).ToString(), nr(0).ToString()},
                              Werte("SELECT ArtNr FROM `grArtikel-Lagerbestand` WHERE ArtNr IN (@p0, @p1, @p2) UNION ALL " &

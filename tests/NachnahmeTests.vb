@@ -172,10 +172,13 @@ Namespace IntraSell_Net_ImpEx.Tests
                          grid.BeginEdit(True)
                          grid.EditingControl.Text = "12,50"
                          grid.CurrentCell = grid.Rows(1).Cells(5)
+                         ' The cell still being edited is saved too.
+                         grid.BeginEdit(True)
+                         grid.EditingControl.Text = "25,00"
                          f.BindingNavigatorSaveItem.PerformClick()
-                         Assert.Equal("€ 32,50", f.TextBoxTotal.Text)
+                         Assert.Equal("€ 37,50", f.TextBoxTotal.Text)
                      End Sub)
-                Assert.Equal({"12,50", "20,00"}, Query("SELECT NNBetrag FROM addin_kreditkarte_nachnameerf_eingang ORDER BY Nr").Rows.Cast(Of DataRow).Select(Function(r) CStr(r(0))))
+                Assert.Equal({"12,50", "25,00"}, Query("SELECT NNBetrag FROM addin_kreditkarte_nachnameerf_eingang ORDER BY Nr").Rows.Cast(Of DataRow).Select(Function(r) CStr(r(0))))
             Finally
                 Schliessen()
             End Try
@@ -303,18 +306,21 @@ Namespace IntraSell_Net_ImpEx.Tests
         Public Sub J20_ZuordnenErfasstPassendeZahlungen()
             Vorbereiten("T20")
             Auftrag(20299051, 77D)
-            Exec("INSERT INTO addin_zahlungseingang (KontoNr, Datum, Kundenname, AuftragNr, Betrag) VALUES ('Paypal', @p0, 'Eva', 20299051, 77), ('Paypal', @p0, 'Eva', 20299051, 5)", Heute.AddDays(-1))
+            ' An order older than the listed months is paid with the payment's own values.
+            Auftrag(20299052, 40D, tageAlt:=200)
+            Exec("INSERT INTO addin_zahlungseingang (KontoNr, Datum, Kundenname, AuftragNr, Betrag) VALUES ('Paypal', @p0, 'Eva', 20299051, 77), ('Paypal', @p0, 'Eva', 20299051, 5), ('Paypal', @p0, 'Eva', 20299052, 40)", Heute.AddDays(-1))
             Try
                 Dim z = OeffnenImport("T20")
                 ' Opened a second time from the menu, the import still records each payment once.
                 OnUi(Sub() My.MyProject.Forms.FormNachnahme.PaypalImportToolStripMenuItem.PerformClick())
                 OnUi(Sub() z.ZahlungenZuordnenToolStripMenuItem.PerformClick())
-                Assert.Equal("Es wurden 1 Datensätze zugeordnet!", Messages.Last())
-                Assert.Equal("77,00", Zeile("SELECT Betrag FROM addin_zahlungseingang WHERE ZahlungZugeordnet"))
-                Assert.Equal("€ 77,00", OnUi(Function() My.MyProject.Forms.FormNachnahme.TextBoxTotal.Text))
-                Assert.Equal("T20|990001|20299551|77,00", Zeile("SELECT AuszugsGruppe, KundNr, AuftragNr, NNBetrag FROM addin_kreditkarte_nachnameerf_eingang"))
-                Assert.Equal(2L, Scalar("SELECT COUNT(*) FROM buchVorgang WHERE Nummer IN (20299051, 20299551) AND bezahlt"))
-                Assert.Equal("20299551|77,00|Paypal", Zeile("SELECT Nummer, Betrag, Konto FROM buchZahlungen WHERE Nummer BETWEEN 20299000 AND 20299999"))
+                Dim zeilen = Function(sql As String) Query(sql).Rows.Cast(Of DataRow).Select(Function(r) String.Join("|", r.ItemArray)).ToArray()
+                Assert.Equal("Es wurden 2 Datensätze zugeordnet!", Messages.Last())
+                Assert.Equal("5,00", Zeile("SELECT Betrag FROM addin_zahlungseingang WHERE NOT ZahlungZugeordnet"))
+                Assert.Equal("€ 117,00", OnUi(Function() My.MyProject.Forms.FormNachnahme.TextBoxTotal.Text))
+                Assert.Equal({"T20|990001|20299551|77,00", "T20|990001|20299552|40,00"}, zeilen("SELECT AuszugsGruppe, KundNr, AuftragNr, NNBetrag FROM addin_kreditkarte_nachnameerf_eingang ORDER BY Nr"))
+                Assert.Equal(4L, Scalar("SELECT COUNT(*) FROM buchVorgang WHERE Nummer IN (20299051, 20299551, 20299052, 20299552) AND bezahlt"))
+                Assert.Equal({"20299551|77,00|Paypal", "20299552|40,00|Paypal"}, zeilen("SELECT Nummer, Betrag, Konto FROM buchZahlungen WHERE Nummer BETWEEN 20299000 AND 20299999 ORDER BY Nummer"))
             Finally
                 Schliessen()
             End Try

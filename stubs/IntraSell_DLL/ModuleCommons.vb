@@ -1,6 +1,5 @@
 ' Replacement for the outside library IntraSell_DLL (data access), which can't be had: running SQL on
 ' the program's connection.
-Imports System.Text.RegularExpressions
 Imports MySql.Data.MySqlClient
 
 Public Module ModuleCommons
@@ -15,13 +14,12 @@ Public Module ModuleCommons
     End Sub
 
     ''' <summary>
-    ''' Runs the command (several statements may follow each other). Names quoted in brackets, such as
-    ''' [Value], are quoted in backticks for MariaDB.
+    ''' Runs the command (several statements may follow each other) and gives the number of rows it
+    ''' changed.
     ''' </summary>
-    Public Sub RunSQL(cmd As MySqlCommand)
-        cmd.CommandText = Regex.Replace(cmd.CommandText, "\[(\w+)\]", "`$1`")
-        Ausfuehren(cmd, Function() cmd.ExecuteNonQuery())
-    End Sub
+    Public Function RunSQL(cmd As MySqlCommand) As Integer
+        Return Ausfuehren(cmd, Function() cmd.ExecuteNonQuery())
+    End Function
 
     Public Function OpenRecordsetInMemory(sql As String) As DataTable
         Return OpenRecordsetInMemory(New MySqlCommand(sql))
