@@ -101,7 +101,7 @@ Public Class AbstractMenuForm
         End Try
     End Sub
 
-    Private Sub FormImportArtikel_Verlassen() Handles MyBase.Verlassen
+    Private Sub AbstractMenuForm_Verlassen() Handles MyBase.Verlassen
         Me.Close()
     End Sub
 

@@ -173,7 +173,7 @@ SET ArtKatNr = (SELECT artkatnr FROM  `grartikel-kategorien` WHERE NAME LIKE 'Pi
 
     End Sub
 
-    Private Sub FormDatenBereinigen_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub FormArtikelDatenBereinigen_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         AddHandler WriteLog, AddressOf Log
     End Sub
 
@@ -187,7 +187,7 @@ SET ArtKatNr = (SELECT artkatnr FROM  `grartikel-kategorien` WHERE NAME LIKE 'Pi
 
     End Sub
 
-    Private Sub FormDatenBereinigen_Verlassen() Handles Me.Verlassen
+    Private Sub FormArtikelDatenBereinigen_Verlassen() Handles Me.Verlassen
         Me.Close()
     End Sub
 End Class

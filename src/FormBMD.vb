@@ -5,7 +5,7 @@ Imports IntraSell_Net_Base
 
 Public Class FormBMD
 
-    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles Me.Load
+    Private Sub FormBMD_Load(sender As Object, e As EventArgs) Handles Me.Load
         Try
             Cursor = Cursors.Default
 

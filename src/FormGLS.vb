@@ -2,7 +2,7 @@ Imports IntraSell_Net_Base
 
 Public Class FormGLS
 #Region "Form Events"
-    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub FormGLS_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
             ' The adapter must share this connection before any Fill.
             GLSExportTableAdapter.Connection = IntraSell_DLL.FunctionsDB.CurrentDB
@@ -32,10 +32,10 @@ Public Class FormGLS
             ' Refills the grid so the file holds the rows as they are after the update above, not
             ' the earlier preview.
             GLSExportTableAdapter.Fill(DsGLS.GLSExport)
-            Dim encoding1252 As System.Text.Encoding = System.Text.Encoding.GetEncoding("iso-8859-1")
+            Dim encodingLatin1 As System.Text.Encoding = System.Text.Encoding.GetEncoding("iso-8859-1")
             ' The CSV is written from the grid, not the table, so the designer's column order and
             ' headers set the file's layout.
-            FunctionsDataGrid.ExportDGToCSV(DataGridViewExport, txtFilenamePaketdaten.Text, encoding1252, False)
+            FunctionsDataGrid.ExportDGToCSV(DataGridViewExport, txtFilenamePaketdaten.Text, encodingLatin1, False)
 
             ButtonExportPaketdaten.ForeColor = Color.Green
         Catch ex As Exception

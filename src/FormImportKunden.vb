@@ -17,7 +17,7 @@ Public Class FormImportKunden
     End Function
 
 
-    Private Sub FormImportArtikel_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub FormImportKunden_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
             intrasell.Init(GetConnString)
             Dim pathDest As String
@@ -188,7 +188,7 @@ Public Class FormImportKunden
         Export(CSV_HEADER_GOOGLE_CONTACTS, ",", "contacts.csv")
     End Sub
 
-    Private Sub FormImportArtikel_Verlassen() Handles Me.Verlassen
+    Private Sub FormImportKunden_Verlassen() Handles Me.Verlassen
         Me.Close()
     End Sub
 

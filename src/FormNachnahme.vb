@@ -41,7 +41,7 @@ ORDER BY AuszugsGruppe
             End If
             Call Requery(True)
 
-            AddHandler BindingNavigatorSaveItem.Click, AddressOf GrartikelBindingNavigatorSaveItem_Click
+            AddHandler BindingNavigatorSaveItem.Click, AddressOf BindingNavigatorSaveItem_Click
 
         Catch ex As Exception
             HandleAppError(ex)
@@ -62,7 +62,7 @@ ORDER BY AuszugsGruppe
         End Try
     End Sub
 
-    Private Sub GrartikelBindingNavigatorSaveItem_Click(sender As Object, e As EventArgs) Handles ToolStripButtonEdit.Click
+    Private Sub BindingNavigatorSaveItem_Click(sender As Object, e As EventArgs) Handles ToolStripButtonEdit.Click
         Try
             call SaveSettings()
             DataGridView_NachnameErf_Eingang.EndEdit()
@@ -171,7 +171,7 @@ ORDER BY AuszugsGruppe
             Dim res = FormNachnahmeExport.ShowDialog()
             If res = DialogResult.OK Then
                 Dim filename As String = FormNachnahmeExport.txtFilenameBuchungen.Text
-                Call ButtonExportBuchungen_Click(filename)
+                Call ExportBuchungen(filename)
                 txtFilenameBuchungen.Text = filename
                 Call SaveSettings()
             End If
@@ -179,7 +179,7 @@ ORDER BY AuszugsGruppe
             HandleAppError(ex)
         End Try
     End Sub
-    Private Sub ButtonExportBuchungen_Click(txtFilenameBuchungen As String)
+    Private Sub ExportBuchungen(filename As String)
         Try
 
             ' The tab is selected first so the grid is shown and its rows are built before it is
@@ -189,15 +189,15 @@ ORDER BY AuszugsGruppe
             BMDExportTableAdapter.Fill(DsNachnahme.BMDExport)
             ' An existing file is never overwritten. Nothing is exported or marked, and the caller
             ' still stores the file name.
-            If File.Exists(txtFilenameBuchungen) Then
-                call MsgBox($"Die Datei {txtFilenameBuchungen} ist bereits vorhanden!", MsgBoxStyle.Exclamation)
+            If File.Exists(filename) Then
+                call MsgBox($"Die Datei {filename} ist bereits vorhanden!", MsgBoxStyle.Exclamation)
             Else
-                Call ExportDGToCSV(DataGridViewBMDBuchungen, txtFilenameBuchungen)
+                Call ExportDGToCSV(DataGridViewBMDBuchungen, filename)
                 ' This marks every row still at 0 or null as exported. It runs only after the CSV
                 ' was written, so an export exception leaves the rows unmarked.
                 Call ModuleCommons.RunSQL(sql_export_commit)
                 call SaveSettings()
-                call MsgBox($"Fertig! Die Datei {txtFilenameBuchungen} wurde erstellt!", MsgBoxStyle.Information)
+                call MsgBox($"Fertig! Die Datei {filename} wurde erstellt!", MsgBoxStyle.Information)
                 call Requery(False)
             End If
         Catch ex As Exception
@@ -315,7 +315,7 @@ ORDER BY AuszugsGruppe
     End Sub
 
 
-    Private Sub txtTeilRechNR_Validated(sender As Object, e As EventArgs) Handles txtTeilRechNR.TextChanged
+    Private Sub txtTeilRechNR_TextChanged(sender As Object, e As EventArgs) Handles txtTeilRechNR.TextChanged
         Call DoFilter()
     End Sub
 

@@ -13,7 +13,7 @@ Public Class FormZahlungseingang
 
       End Sub
 
-      Private Sub FormPaypalZahlungen_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+      Private Sub FormZahlungseingang_Load(sender As Object, e As EventArgs) Handles MyBase.Load
             Try
                 ' The default range runs from 30 days ago to tomorrow, so rows dated today at any
                 ' time fall inside it.
