@@ -99,7 +99,7 @@ DELETE FROM ofadressen WHERE idnr IN (SELECT IDNR_DUPL FROM ofadressentmp);
             ' One pass removes at most one record per group, so this repeats until no group has
             ' more than one record.
             Do While PruefeDoppelteAnzahl() > 0
-                RaiseEvent WriteLog("PruefeDoppelteAnzahl() - " & CStr(PruefeDoppelteAnzahl()))
+                RaiseEvent WriteLog("PruefeDoppelteAnzahl() - " & PruefeDoppelteAnzahl())
                 RunSQL(sql_drop)
                 RunSQL(sql_create)
                 RunSQL(sql_movedata)
@@ -123,13 +123,13 @@ DELETE FROM ofadressen WHERE idnr IN (SELECT IDNR_DUPL FROM ofadressentmp);
     End Sub
 
     Sub Log(msg As String)
-        Me.TextBoxDaten.AppendText(msg & Chr(13) & Chr(10))
+        Me.TextBoxDaten.AppendText(msg & vbCrLf)
     End Sub
     Private Sub LabelAnzahl_Click(sender As Object, e As EventArgs) Handles LabelAnzahl.Click
 
     End Sub
 
     Private Sub FormDatenBereinigen_Verlassen() Handles MyBase.Verlassen
-        Me.Close
+        Me.Close()
     End Sub
 End Class

@@ -13,8 +13,7 @@ Public Class FormImportArtikel
 
             ' Setzen application path für export_start.sql
             ' ---------------------------------------------
-            Dim appPath As String = System.IO.Path.GetDirectoryName(Application.ExecutablePath) & "\"
-            ModuleCommons.appPath = appPath
+            ModuleCommons.appPath = System.IO.Path.GetDirectoryName(Application.ExecutablePath) & "\"
 
             ' DB Upgrade und application path für Exporte setzen
             ' --------------------------------------------------
@@ -167,8 +166,8 @@ Public Class FormImportArtikel
                 End Try
             Next
 
-            MsgBox(CStr(nok) & " Artikel erfolgreich importiert." & vbCrLf &
-                   CStr(nfehler) & " Artikel mit Fehler.",
+            MsgBox(nok & " Artikel erfolgreich importiert." & vbCrLf &
+                   nfehler & " Artikel mit Fehler.",
                    MsgBoxStyle.OkCancel)
 
         Catch ex As Exception

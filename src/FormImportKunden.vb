@@ -20,10 +20,7 @@ Public Class FormImportKunden
     Private Sub FormImportKunden_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
             intrasell.Init(GetConnString)
-            Dim pathDest As String
-            pathDest = System.IO.Path.GetDirectoryName(Application.ExecutablePath) + "\"
-
-            ModuleCommons.appPath = pathDest
+            ModuleCommons.appPath = System.IO.Path.GetDirectoryName(Application.ExecutablePath) + "\"
 
             ClassDBUpgrade.ProcessAllSQLFilesStatic()
 

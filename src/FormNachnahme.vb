@@ -37,7 +37,7 @@ ORDER BY AuszugsGruppe
             ' An empty settings table gets a new row so the bound group, date and file-name
             ' controls have a target. SaveSettings then writes it.
             If AddinkreditkartenachnameerfvarsBindingSource.Current Is Nothing Then
-                Dim dummy As Object = AddinkreditkartenachnameerfvarsBindingSource.AddNew()
+                AddinkreditkartenachnameerfvarsBindingSource.AddNew()
             End If
             Call Requery(True)
 
@@ -64,7 +64,7 @@ ORDER BY AuszugsGruppe
 
     Private Sub BindingNavigatorSaveItem_Click(sender As Object, e As EventArgs) Handles ToolStripButtonEdit.Click
         Try
-            call SaveSettings()
+            Call SaveSettings()
             DataGridView_NachnameErf_Eingang.EndEdit()
             AddinkreditkartenachnameerfeingangBindingSource.EndEdit()
             Addin_kreditkarte_nachnameerf_eingangTableAdapter.Update(DsNachnahme.addin_kreditkarte_nachnameerf_eingang)
@@ -190,15 +190,15 @@ ORDER BY AuszugsGruppe
             ' An existing file is never overwritten. Nothing is exported or marked, and the caller
             ' still stores the file name.
             If File.Exists(filename) Then
-                call MsgBox($"Die Datei {filename} ist bereits vorhanden!", MsgBoxStyle.Exclamation)
+                Call MsgBox($"Die Datei {filename} ist bereits vorhanden!", MsgBoxStyle.Exclamation)
             Else
                 Call ExportDGToCSV(DataGridViewBMDBuchungen, filename)
                 ' This marks every row still at 0 or null as exported. It runs only after the CSV
                 ' was written, so an export exception leaves the rows unmarked.
                 Call ModuleCommons.RunSQL(sql_export_commit)
-                call SaveSettings()
-                call MsgBox($"Fertig! Die Datei {filename} wurde erstellt!", MsgBoxStyle.Information)
-                call Requery(False)
+                Call SaveSettings()
+                Call MsgBox($"Fertig! Die Datei {filename} wurde erstellt!", MsgBoxStyle.Information)
+                Call Requery(False)
             End If
         Catch ex As Exception
             HandleAppError(ex)
@@ -407,9 +407,8 @@ ORDER BY AuszugsGruppe
         If dgv.Rows.Count < 0 Then Exit Sub
         Dim t As Decimal = 0
         For Each r In dgv.Rows
-            ' Index 5 is the NNBetrag column in designer order, so reordering the columns changes
-            ' what is summed. Non-numeric cells are skipped.
-            Dim s = r.Cells(5).Value
+            ' Non-numeric cells are skipped.
+            Dim s = r.Cells(NNBetragDataGridViewTextBoxColumn.Index).Value
             If IsNumeric(s) Then
                 t = t + s
             End If

@@ -133,8 +133,8 @@ Public Class FormZahlungseingang
 
                             ' With Insert Ignore, MySQL skips rows that collide with an existing
                             ' key without an error. Anzahl counts only the rows inserted.
-                            Dim sqll As String = "Insert Ignore into addin_zahlungseingang (Datum, Kundenname, AuftragNr, Betrag, KontoNr) values (@Datum, @Kundenname, @AuftragNr, @Betrag, @KontoNr ) "
-                            Dim sqlCommand As New MySqlCommand(sqll)
+                            Dim sql As String = "Insert Ignore into addin_zahlungseingang (Datum, Kundenname, AuftragNr, Betrag, KontoNr) values (@Datum, @Kundenname, @AuftragNr, @Betrag, @KontoNr ) "
+                            Dim sqlCommand As New MySqlCommand(sql)
                             sqlCommand.Connection = intrasell.MySQLConn()
                             ' Any other date format throws, which ends the import of the remaining
                             ' lines.
@@ -181,8 +181,8 @@ Public Class FormZahlungseingang
                         ' name, so "-" is stored.
                         If IsNumeric(tokens(2)) Then
 
-                            Dim sqll As String = "Insert Ignore into addin_zahlungseingang (Datum, Kundenname, AuftragNr, Betrag, KontoNr) values (@Datum, @Kundenname, @AuftragNr, @Betrag, @KontoNr ) "
-                            Dim sqlCommand As New MySqlCommand(sqll)
+                            Dim sql As String = "Insert Ignore into addin_zahlungseingang (Datum, Kundenname, AuftragNr, Betrag, KontoNr) values (@Datum, @Kundenname, @AuftragNr, @Betrag, @KontoNr ) "
+                            Dim sqlCommand As New MySqlCommand(sql)
                             sqlCommand.Connection = intrasell.MySQLConn()
                             Dim GcDate As DateTime = DateTime.ParseExact(tokens(0), "dd.MM.yyyy", CultureInfo.InvariantCulture)
                             sqlCommand.Parameters.AddWithValue("Datum", GcDate)

@@ -69,8 +69,7 @@ COLLATE='utf8_general_ci'
             Paketnummer = ""
 
             lines = lines + 1
-            Dim tmp = row(0)
-            If IsNull(tmp) = 0 Then
+            If IsNull(row(0)) = 0 Then
                 Dim Werte() = Split(row(0), ";")
                 If Werte.Length > 0 Then
                     ' Invoice number is the second semicolon field, tracking number the third;
