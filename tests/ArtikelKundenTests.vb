@@ -3,7 +3,7 @@ Imports System.IO
 Namespace IntraSell_Net_ImpEx.Tests
 
     ''' <summary>
-    ''' Jobs J2 to J8: article and customer import and export through FormImportArtikel and
+    ''' Article and customer import and export through FormImportArtikel and
     ''' FormImportKunden, opened from the main window.
     ''' </summary>
     Public Class ArtikelKundenTests
@@ -42,7 +42,7 @@ Namespace IntraSell_Net_ImpEx.Tests
         End Function
 
         <Fact>
-        Public Sub J2_ArtikelTextMitTabsWirdInsGridGelesen()
+        Public Sub ArtikelTextMitTabsWirdInsGridGelesen()
             ImFenster(Of FormImportArtikel)("Artikel", Function(m) m.ButtonArtikel,
                 Sub(f)
                     f.TextBoxDaten.Text = Liste(String.Join(vbTab, "A1", "9001", "Margherita", "€ 12.50", "13,90", "20.00 %", "Pizza", "Tomate", "groß"), "")
@@ -82,7 +82,7 @@ Namespace IntraSell_Net_ImpEx.Tests
         End Sub
 
         <Fact>
-        Public Sub J3_ArtikelImportSpeichertJedeZeileUndZaehltFehler()
+        Public Sub ArtikelImportSpeichertJedeZeileUndZaehltFehler()
             Exec("DELETE FROM grArtikel WHERE ExterneNummer LIKE 'AKT-%'")
             ImFenster(Of FormImportArtikel)("Artikel", Function(m) m.ButtonArtikel,
                 Sub(f)
@@ -119,7 +119,7 @@ Namespace IntraSell_Net_ImpEx.Tests
         End Sub
 
         <Fact>
-        Public Sub J4_ArtikelExportGibtDenTextDenDasLesenWiederEinliest()
+        Public Sub ArtikelExportGibtDenTextDenDasLesenWiederEinliest()
             Exec("DELETE FROM grArtikel")
             Exec("INSERT INTO grArtikel (ArtKatNr, Bezeichnung, Barcode, PreisZustellung, PreisBrutto, MWST, Beschreibung, Quelle, ExterneNummer) " &
                  "SELECT ArtKatNr, 'Funghi', '5001', 8.5, 10.2, 10, 'mit Pilzen', 'Liste', 'AKE-1' FROM `grArtikel-Kategorien` WHERE Name = 'Pizza'")
@@ -137,7 +137,7 @@ Namespace IntraSell_Net_ImpEx.Tests
         End Sub
 
         <Fact>
-        Public Sub J5_KundenTextWirdInsGridGelesen()
+        Public Sub KundenTextWirdInsGridGelesen()
             ImFenster(Of FormImportKunden)("Kunden", Function(m) m.ButtonKunden,
                 Sub(f)
                     f.TextBoxDaten.Text = Liste("IDNR;Name;Vorname;Firma;Adresse;Land;PLZ;Ort;Tel;Mobil;Email;UID;Kundengruppe;Preisliste;",
@@ -168,7 +168,7 @@ Namespace IntraSell_Net_ImpEx.Tests
         End Sub
 
         <Fact>
-        Public Sub J6_KundenImportSpeichertAdresseUndEinstellungen_LandSonst43()
+        Public Sub KundenImportSpeichertAdresseUndEinstellungen_LandSonst43()
             Exec("DELETE s, a FROM ofAdressen a LEFT JOIN `ofAdressen-Settings` s USING (IDNR) WHERE a.ExterneID LIKE 'KIT-%'")
             ImFenster(Of FormImportKunden)("Kunden", Function(m) m.ButtonKunden,
                 Sub(f)
@@ -186,13 +186,13 @@ Namespace IntraSell_Net_ImpEx.Tests
         End Sub
 
         ''' <summary>
-        ''' J7 (Kunden.csv) and J8 (contacts.csv): a customer without settings row gets the group "-",
+        ''' Kunden.csv and contacts.csv: a customer without settings row gets the group "-",
         ''' one without address an empty field; a value with the separator is quoted.
         ''' </summary>
         <Theory>
         <InlineData(False)>
         <InlineData(True)>
-        Public Sub J7_J8_KundenExportSchreibtDatei(google As Boolean)
+        Public Sub KundenExportSchreibtDatei(google As Boolean)
             Exec("DELETE FROM `ofAdressen-Settings`")
             Exec("DELETE FROM ofAdressen")
             Exec("INSERT INTO ofAdressen (Name, Vorname, Adresse, Land, PLZ, Ort, Tel, Mobil, Email) VALUES " &

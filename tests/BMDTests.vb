@@ -59,7 +59,7 @@ Namespace IntraSell_Net_ImpEx.Tests
         End Function
 
         <Fact>
-        Public Sub J9_EinstellungenWerdenAngelegtUndBeimExportGespeichert()
+        Public Sub EinstellungenWerdenAngelegtUndBeimExportGespeichert()
             Exec("DELETE FROM impexbmd_vars")
             Dim datei = Path.GetTempFileName()
             Dim f = OeffneBMD()
@@ -81,7 +81,7 @@ Namespace IntraSell_Net_ImpEx.Tests
         End Sub
 
         <Fact>
-        Public Sub J10_StammdatenDerKundenMitRechnungSeitStichtag()
+        Public Sub StammdatenDerKundenMitRechnungSeitStichtag()
             Daten()
             Dim datei = Path.GetTempFileName()
             Dim f = OeffneBMD()
@@ -103,7 +103,7 @@ Namespace IntraSell_Net_ImpEx.Tests
         End Sub
 
         <Fact>
-        Public Sub J11_BuchungenDerRechnungenImZeitraum()
+        Public Sub BuchungenDerRechnungenImZeitraum()
             Daten()
             Dim datei = Path.GetTempFileName()
             Dim f = OeffneBMD()
@@ -127,7 +127,7 @@ Namespace IntraSell_Net_ImpEx.Tests
         End Sub
 
         <Fact>
-        Public Sub J11_Einheit2NimmtDasKontoDesLandesAndereDasDerKundengruppe()
+        Public Sub Einheit2NimmtDasKontoDesLandesAndereDasDerKundengruppe()
             Daten()
             Dim datei = Path.GetTempFileName()
             Dim f = OeffneBMD()
@@ -147,7 +147,7 @@ Namespace IntraSell_Net_ImpEx.Tests
         End Sub
 
         <Fact>
-        Public Sub J12_KontenWerdenGespeichert()
+        Public Sub KontenWerdenGespeichert()
             Daten()
             Exec("INSERT INTO impexbmd_kundengruppenkonten (Kundengruppe, Konto) VALUES ('BMDTestWeg', '4020')")
             Dim f = OeffneBMD()

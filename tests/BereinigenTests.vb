@@ -12,7 +12,7 @@ Namespace IntraSell_Net_ImpEx.Tests
         End Function
 
         <Fact>
-        Public Sub J21_DoppelteAdressenZusammenfuehren()
+        Public Sub DoppelteAdressenZusammenfuehren()
             Exec("DELETE FROM ofAdressen WHERE IDNR BETWEEN 91001 AND 91003")
             For Each id In {91001, 91002, 91003}
                 Exec("INSERT INTO ofAdressen (IDNR, Name, Adresse, Tel, Mobil) VALUES (@p0, 'Doppelt', 'Gasse 1', '0111', '0664')", id)
@@ -52,7 +52,7 @@ Namespace IntraSell_Net_ImpEx.Tests
         End Sub
 
         <Fact>
-        Public Sub J22_ArtikelBereinigenUndZusammenfuehren()
+        Public Sub ArtikelBereinigenUndZusammenfuehren()
             Dim nichtBekannt = Scalar("SELECT ArtKatNr FROM `grArtikel-Kategorien` WHERE Name = 'nicht bekannt'")
             Dim pizza = Scalar("SELECT ArtKatNr FROM `grArtikel-Kategorien` WHERE Name = 'Pizza'")
             Dim nr As New List(Of Integer)

@@ -36,7 +36,7 @@ Namespace IntraSell_Net_ImpEx.Tests
         End Function
 
         <Fact>
-        Public Sub J13_VorschauUndExportDerOffenenAuftraege()
+        Public Sub VorschauUndExportDerOffenenAuftraege()
             Exec("DELETE FROM buchVorgang WHERE Nummer BETWEEN 90001 AND 90004")
             Exec("REPLACE INTO grLand (IDNR, Name, IsoCode2) VALUES (9001, 'Österreich', 'AT')")
             Exec("REPLACE INTO ofAdressen (IDNR, Anrede, Name, Vorname, Firma, Adresse, Land, PLZ, Ort, Tel, Email) VALUES " &
@@ -77,7 +77,7 @@ Namespace IntraSell_Net_ImpEx.Tests
         End Sub
 
         <Fact>
-        Public Sub J13_ExportFehlerFaerbtRotUndBehaeltDiePfade()
+        Public Sub ExportFehlerFaerbtRotUndBehaeltDiePfade()
             Dim f = OeffneGLS()
             Try
                 Messages.Clear()
@@ -94,7 +94,7 @@ Namespace IntraSell_Net_ImpEx.Tests
         End Sub
 
         <Fact>
-        Public Sub J14_PaketnummernAufDieRechnungen()
+        Public Sub PaketnummernAufDieRechnungen()
             Exec("DELETE FROM buchVorgaengeEigenschaften WHERE Nummer BETWEEN 90011 AND 90012")
             ' A pair stored before is not added a second time.
             Exec("INSERT INTO buchVorgaengeEigenschaften (VorgangTyp, Nummer, Name, `Value`) VALUES ('AR', 90011, 'Paketnummer', '500011')")
@@ -111,7 +111,7 @@ Namespace IntraSell_Net_ImpEx.Tests
         End Sub
 
         <Fact>
-        Public Sub J14_ZeilenOhneNummernWerdenUebersprungenOderGemeldet()
+        Public Sub ZeilenOhneNummernWerdenUebersprungenOderGemeldet()
             Exec("DELETE FROM buchVorgaengeEigenschaften WHERE Nummer BETWEEN 90013 AND 90015")
             Dim f = OeffneGLS()
             Try

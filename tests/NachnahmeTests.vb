@@ -3,7 +3,7 @@ Imports System.IO
 Namespace IntraSell_Net_ImpEx.Tests
 
     ''' <summary>
-    ''' Payment entry (FormNachnahme), its BMD export and the payment import (FormZahlungseingang): J15 to J20.
+    ''' Payment entry (FormNachnahme), its BMD export and the payment import (FormZahlungseingang).
     ''' Test rows: customer 990001, orders 20299xxx with their invoices (order + 500), and the jobs' own tables.
     ''' </summary>
     Public Class NachnahmeTests
@@ -65,7 +65,7 @@ Namespace IntraSell_Net_ImpEx.Tests
         End Function
 
         <Fact>
-        Public Sub J15_LaedtGruppenEinstellungenUndAuftraegeUndFiltert()
+        Public Sub LaedtGruppenEinstellungenUndAuftraegeUndFiltert()
             Vorbereiten(Nothing)
             Exec("INSERT INTO addin_kreditkarte_nachnameerf_eingang (AuszugsGruppe, Auszugsdatum, NNBetrag) VALUES ('T15', @p0, 1)", Heute)
             Auftrag(20299001, 123.45D)
@@ -114,7 +114,7 @@ Namespace IntraSell_Net_ImpEx.Tests
         End Sub
 
         <Fact>
-        Public Sub J16_ZahlungBuchtEingangAuftragRechnungUndZahlung()
+        Public Sub ZahlungBuchtEingangAuftragRechnungUndZahlung()
             Vorbereiten("T16")
             Auftrag(20299011, 50D)
             Dim f = Oeffnen()
@@ -160,7 +160,7 @@ Namespace IntraSell_Net_ImpEx.Tests
         End Sub
 
         <Fact>
-        Public Sub J17_SpeichernSchreibtGeaenderteEingaenge()
+        Public Sub SpeichernSchreibtGeaenderteEingaenge()
             Vorbereiten("T17")
             Exec("INSERT INTO addin_kreditkarte_nachnameerf_eingang (AuszugsGruppe, Auszugsdatum, KundNr, AuftragNr, NNBetrag, Exportiert) VALUES " &
                  "('T17', @p0, 990001, 20299521, 10, 0), ('T17', @p0, 990001, 20299522, 20, 0)", Heute)
@@ -204,7 +204,7 @@ Namespace IntraSell_Net_ImpEx.Tests
         End Sub
 
         <Fact>
-        Public Sub J18_BMDExportSchreibtNeueEingaengeUndMarktSie()
+        Public Sub BMDExportSchreibtNeueEingaengeUndMarktSie()
             Vorbereiten("T18 Österreich")
             Exec("INSERT INTO addin_kreditkarte_nachnameerf_eingang (AuszugsGruppe, Auszugsdatum, KundNr, AuftragNr, NNBetrag, Exportiert) VALUES " &
                  "('T18 Österreich', '2021-05-03', 990001, 20299531, 10.5, 0), ('T18', '2021-05-03', 990001, 20299532, 4, NULL), ('T18', '2021-05-03', 990001, 20299533, 7, -1)")
@@ -255,7 +255,7 @@ Namespace IntraSell_Net_ImpEx.Tests
         End Function
 
         <Fact>
-        Public Sub J19_ImportiertPaypalUndKreditkarteUndListetNachDatum()
+        Public Sub ImportiertPaypalUndKreditkarteUndListetNachDatum()
             Vorbereiten("T19")
             Dim tag = Heute.AddDays(-2).ToString("dd.MM.yyyy")
             Dim paypal = Datei("Datum;Name;Betrag;Auftrag", $"{tag};Max Muster;12,50;20299041")
@@ -303,7 +303,7 @@ Namespace IntraSell_Net_ImpEx.Tests
         End Sub
 
         <Fact>
-        Public Sub J20_ZuordnenErfasstPassendeZahlungen()
+        Public Sub ZuordnenErfasstPassendeZahlungen()
             Vorbereiten("T20")
             Auftrag(20299051, 77D)
             ' An order older than the listed months is paid with the payment's own values.
