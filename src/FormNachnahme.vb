@@ -460,8 +460,7 @@ ORDER BY AuszugsGruppe
             Me.KontoNr.Text = KontoNr
 
             Call ZahlungErfassen()
-            Addin_kreditkarte_nachnameerf_eingangTableAdapter.Fill(DsNachnahme.addin_kreditkarte_nachnameerf_eingang, AuszugsGruppe.Text)
-            Call DataGridView_NachnameErf_Eingang_DataBindingComplete(DataGridView_NachnameErf_Eingang, Nothing)
+            Call Requery(False)
 
         Catch ex As Exception
             HandleAppError(ex)
