@@ -17,6 +17,9 @@ Namespace IntraSell_Net_ImpEx.Tests
         Public FileToOpen As String
 
         Private ui As SynchronizationContext
+        Private ReadOnly beantwortet As New HashSet(Of Form)
+        Private unbehandelt As Exception
+        Private haengt As String
         Private programGestartet As Boolean
 
         Private Sub StarteUi()
@@ -26,6 +29,9 @@ Namespace IntraSell_Net_ImpEx.Tests
                                     SynchronizationContext.SetSynchronizationContext(ui)
                                     Dim watcher As New Windows.Forms.Timer With {.Interval = 100}
                                     AddHandler watcher.Tick, AddressOf Beantworte
+                                    ' An exception that no handler of the program catches fails the test, in place
+                                    ' of Mono's error dialog, which nothing would close.
+                                    AddHandler Application.ThreadException, Sub(s, e) unbehandelt = e.Exception
                                     watcher.Start()
                                     bereit.Set()
                                     Application.Run()
@@ -36,20 +42,30 @@ Namespace IntraSell_Net_ImpEx.Tests
             bereit.WaitOne()
         End Sub
 
+        ''' <summary>
+        ''' Answers each box and dialog once. The click runs after the timer's tick: Mono fires no tick while one
+        ''' runs, so a box that the click brings up would otherwise stay open.
+        ''' </summary>
         Private Sub Beantworte(sender As Object, e As EventArgs)
             For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
                 Dim typ = f.GetType()
+                If Not f.Visible OrElse (typ.Name <> "MessageBoxForm" AndAlso typ.Name <> "DialogForm") OrElse Not beantwortet.Add(f) Then Continue For
                 If typ.Name = "MessageBoxForm" Then
                     Messages.Add(CStr(typ.GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(f)))
                     Dim buttons = f.Controls.OfType(Of Button)()
                     Dim b = If(buttons.FirstOrDefault(Function(x) x.DialogResult = Answer), buttons.First())
-                    b.PerformClick()
+                    f.BeginInvoke(New MethodInvoker(AddressOf b.PerformClick))
                 ElseIf typ.Name = "DialogForm" Then
                     Dim dialog = typ.GetField("owner", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(f)
                     Dim feld = GetType(FileDialog).GetField("fileNameComboBox", BindingFlags.Instance Or BindingFlags.NonPublic)
-                    CType(feld.GetValue(dialog), ComboBox).Text = FileToOpen
                     Dim ok = GetType(FileDialog).GetField("openSaveButton", BindingFlags.Instance Or BindingFlags.NonPublic)
-                    CType(ok.GetValue(dialog), Button).PerformClick()
+                    f.BeginInvoke(New MethodInvoker(Sub()
+                                                        ' The full path is typed, so the folder Mono shows (the one
+                                                        ' it remembers, maybe gone since) is not checked.
+                                                        CType(dialog, FileDialog).CheckPathExists = False
+                                                        CType(feld.GetValue(dialog), ComboBox).Text = FileToOpen
+                                                        CType(ok.GetValue(dialog), Button).PerformClick()
+                                                    End Sub))
                 End If
             Next
         End Sub
@@ -61,18 +77,31 @@ Namespace IntraSell_Net_ImpEx.Tests
                  End Function)
         End Sub
 
+        ''' <summary>
+        ''' Runs f on the UI thread and returns its result. A UI that has not come back after two minutes fails the
+        ''' test, naming the windows still open, and every later call at once.
+        ''' </summary>
         Public Function OnUi(Of T)(f As Func(Of T)) As T
             If ui Is Nothing Then StarteUi()
+            If haengt IsNot Nothing Then Throw New TimeoutException(haengt)
             Dim ergebnis As T
             Dim fehler As Exception = Nothing
-            ui.Send(Sub()
+            Dim fertig As New ManualResetEvent(False)
+            unbehandelt = Nothing
+            ui.Post(Sub()
                         Try
                             ergebnis = f()
                             Application.DoEvents()
                         Catch ex As Exception
                             fehler = ex
                         End Try
+                        fertig.Set()
                     End Sub, Nothing)
+            If Not fertig.WaitOne(TimeSpan.FromMinutes(2)) Then
+                haengt = "UI blocked, open: " & String.Join(", ", Application.OpenForms.Cast(Of Form).Select(Function(x) x.GetType().Name & " '" & x.Text & "'"))
+                Throw New TimeoutException(haengt)
+            End If
+            fehler = If(fehler, unbehandelt)
             If fehler IsNot Nothing Then Throw New TargetInvocationException(fehler.Message, fehler)
             Return ergebnis
         End Function
