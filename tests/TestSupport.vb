@@ -17,7 +17,7 @@ Namespace IntraSell_Net_ImpEx.Tests
         Public FileToOpen As String
 
         Private ui As SynchronizationContext
-        Private ReadOnly beantwortet As New HashSet(Of Form)
+        Private ReadOnly gesehen As New HashSet(Of Form)
         Private unbehandelt As Exception
         Private haengt As String
         Private programGestartet As Boolean
@@ -43,13 +43,13 @@ Namespace IntraSell_Net_ImpEx.Tests
         End Sub
 
         ''' <summary>
-        ''' Answers each box and dialog once. The click runs after the timer's tick: Mono fires no tick while one
-        ''' runs, so a box that the click brings up would otherwise stay open.
+        ''' Answers each box and dialog the first time it is seen. The click runs after the timer's tick: Mono
+        ''' fires no tick while one runs, so a box that the click brings up would otherwise stay open.
         ''' </summary>
         Private Sub Beantworte(sender As Object, e As EventArgs)
             For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
                 Dim typ = f.GetType()
-                If Not f.Visible OrElse (typ.Name <> "MessageBoxForm" AndAlso typ.Name <> "DialogForm") OrElse Not beantwortet.Add(f) Then Continue For
+                If Not f.Visible OrElse Not gesehen.Add(f) Then Continue For
                 If typ.Name = "MessageBoxForm" Then
                     Messages.Add(CStr(typ.GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(f)))
                     Dim buttons = f.Controls.OfType(Of Button)()
