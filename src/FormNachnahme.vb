@@ -448,13 +448,14 @@ ORDER BY AuszugsGruppe
 
     ''' <summary>
     ''' The controls are filled first because ZahlungErfassen reads all its values from them. The
-    ''' order number goes first, as its filter fills or clears the other fields.
+    ''' order number goes first, as its filter fills or clears the other fields. An empty customer
+    ''' (the order has no invoice yet) keeps the one the filter filled in from the order.
     ''' </summary>
     Private Sub PayPalZahlungErfasst(AuftragNr As Integer, RechnungNr As Integer, Betrag As Decimal, Datum As DateTime, KundenNr As String, KontoNr As String)
         Try
 
             txtTeilRechNR.Text = AuftragNr
-            KundeNr.Text = KundenNr
+            If KundenNr <> "" Then KundeNr.Text = KundenNr
             NNBetrag.Text = Betrag
             RechNr.Text = RechnungNr
             Me.KontoNr.Text = KontoNr

@@ -12,7 +12,7 @@ Namespace IntraSell_Net_ImpEx.Tests
 
         Private Shared Sub Aufraeumen()
             Exec("DELETE FROM buchVorgang WHERE Nummer BETWEEN 20299000 AND 20299999")
-            Exec("DELETE FROM buchZahlungen WHERE Nummer BETWEEN 20299000 AND 20299999")
+            Exec("DELETE FROM buchZahlungen WHERE Nummer BETWEEN 20299000 AND 20299999 OR Nummer = 0")
             Exec("DELETE FROM ofAdressen WHERE IDNR = 990001")
             Exec("DELETE FROM addin_kreditkarte_nachnameerf_eingang")
             Exec("DELETE FROM addin_kreditkarte_nachnameerf_vars")
@@ -308,19 +308,21 @@ Namespace IntraSell_Net_ImpEx.Tests
             Auftrag(20299051, 77D)
             ' An order older than the listed months is paid with the payment's own values.
             Auftrag(20299052, 40D, tageAlt:=200)
-            Exec("INSERT INTO addin_zahlungseingang (KontoNr, Datum, Kundenname, AuftragNr, Betrag) VALUES ('Paypal', @p0, 'Eva', 20299051, 77), ('Paypal', @p0, 'Eva', 20299051, 5), ('Paypal', @p0, 'Eva', 20299052, 40)", Heute.AddDays(-1))
+            ' An order without an invoice is paid for its own customer, with invoice 0.
+            Exec("INSERT INTO buchVorgang (Typ, Nummer, KundNr, Datum, SummeBrutto) VALUES ('AU', 20299053, 990001, @p0, 45)", Heute.AddDays(-10))
+            Exec("INSERT INTO addin_zahlungseingang (KontoNr, Datum, Kundenname, AuftragNr, Betrag) VALUES ('Paypal', @p0, 'Eva', 20299051, 77), ('Paypal', @p0, 'Eva', 20299051, 5), ('Paypal', @p0, 'Eva', 20299052, 40), ('Paypal', @p0, 'Eva', 20299053, 45)", Heute.AddDays(-1))
             Try
                 Dim z = OeffnenImport("T20")
                 ' Opened a second time from the menu, the import still records each payment once.
                 OnUi(Sub() My.MyProject.Forms.FormNachnahme.PaypalImportToolStripMenuItem.PerformClick())
                 OnUi(Sub() z.ZahlungenZuordnenToolStripMenuItem.PerformClick())
                 Dim zeilen = Function(sql As String) Query(sql).Rows.Cast(Of DataRow).Select(Function(r) String.Join("|", r.ItemArray)).ToArray()
-                Assert.Equal("Es wurden 2 Datensätze zugeordnet!", Messages.Last())
+                Assert.Equal("Es wurden 3 Datensätze zugeordnet!", Messages.Last())
                 Assert.Equal("5,00", Zeile("SELECT Betrag FROM addin_zahlungseingang WHERE NOT ZahlungZugeordnet"))
-                Assert.Equal("€ 117,00", OnUi(Function() My.MyProject.Forms.FormNachnahme.TextBoxTotal.Text))
-                Assert.Equal({"T20|990001|20299551|77,00", "T20|990001|20299552|40,00"}, zeilen("SELECT AuszugsGruppe, KundNr, AuftragNr, NNBetrag FROM addin_kreditkarte_nachnameerf_eingang ORDER BY Nr"))
-                Assert.Equal(4L, Scalar("SELECT COUNT(*) FROM buchVorgang WHERE Nummer IN (20299051, 20299551, 20299052, 20299552) AND bezahlt"))
-                Assert.Equal({"20299551|77,00|Paypal", "20299552|40,00|Paypal"}, zeilen("SELECT Nummer, Betrag, Konto FROM buchZahlungen WHERE Nummer BETWEEN 20299000 AND 20299999 ORDER BY Nummer"))
+                Assert.Equal("€ 162,00", OnUi(Function() My.MyProject.Forms.FormNachnahme.TextBoxTotal.Text))
+                Assert.Equal({"T20|990001|20299551|77,00", "T20|990001|20299552|40,00", "T20|990001|0|45,00"}, zeilen("SELECT AuszugsGruppe, KundNr, AuftragNr, NNBetrag FROM addin_kreditkarte_nachnameerf_eingang ORDER BY Nr"))
+                Assert.Equal(5L, Scalar("SELECT COUNT(*) FROM buchVorgang WHERE Nummer IN (20299051, 20299551, 20299052, 20299552, 20299053) AND bezahlt"))
+                Assert.Equal({"0|45,00|Paypal", "20299551|77,00|Paypal", "20299552|40,00|Paypal"}, zeilen("SELECT Nummer, Betrag, Konto FROM buchZahlungen WHERE Nummer BETWEEN 20299000 AND 20299999 OR Nummer = 0 ORDER BY Nummer"))
             Finally
                 Schliessen()
             End Try
